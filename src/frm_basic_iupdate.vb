@@ -1,0 +1,104 @@
+Public Class frm_basic_iupdate
+    Dim WithEvents httpClient As Net.WebClient
+    Dim bExit_OK As Boolean
+
+
+    Private Sub frm_basic_iupdate_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        bExit_OK = False
+
+        Call LanguageSet()
+
+        btn_Update.Visible = True
+        btn_Cancel.Visible = True
+        lbl_Confirmation.Visible = True
+
+        btn_OK.Visible = False
+        ProgressBar1.Visible = False
+        txt_Info.Visible = False
+
+        ProgressBar1.Value = 0
+        ProgressBar1.Maximum = 100
+    End Sub
+
+    Private Sub DB_iLoad(sFNameURL As String, sFNameSAVE As String)
+
+        httpClient = New Net.WebClient()
+        Dim sFNameUrl_ As String = sFNameURL
+        Dim sFNameSave_ As String = sFNameSAVE
+
+
+        Try
+            ProgressBar1.Visible = True
+            httpClient.DownloadFileAsync(New Uri(sFNameUrl_), sFNameSave_)
+        Catch ex As Exception
+            MsgBox("PneumaCalc Error" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, Nothing)
+        End Try
+    End Sub
+
+    Private Sub httpClient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles httpClient.DownloadFileCompleted
+
+        ProgressBar1.Visible = False
+
+        mdl_basic_ini.Cyl_Load(sAppDataFolder & "\PneumaCalc\cyl.rdb")
+
+        Dim sTemp As String = sLX_DB_Update(4) & iDB_FileVersion & sLX_DB_Update(5) & vbNewLine & vbNewLine & iCylType_Count & sLX_DB_Update(6)
+
+        txt_Info.Text = sTemp
+        txt_Info.Visible = True
+        btn_OK.Enabled = True
+    End Sub
+
+
+    Private Sub httpClient_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles httpClient.DownloadProgressChanged
+
+        Dim TotalBytesReceived, TotalBytesToReceive As Long
+
+        With ProgressBar1
+            .Value = e.ProgressPercentage
+
+            TotalBytesToReceive = e.TotalBytesToReceive / 1024
+            TotalBytesReceived = e.BytesReceived / 1024
+
+            If TotalBytesToReceive < 1 Then TotalBytesToReceive = 1
+            If TotalBytesReceived < 1 Then TotalBytesReceived = 1
+
+            lbl_Confirmation.Text = TotalBytesReceived.ToString & sLX_DB_Update(7) & TotalBytesToReceive.ToString & sLX_DB_Update(8)
+        End With
+    End Sub
+
+    Private Sub btn_Update_Click(sender As System.Object, e As System.EventArgs) Handles btn_Update.Click
+        btn_Update.Visible = False
+        btn_Cancel.Visible = False
+        btn_OK.Visible = True
+        btn_OK.Enabled = False
+
+        Call DB_iLoad("http://www.lormelin.de/products/jalvera/downloads/cyl.rdb", sAppDataFolder & "\PneumaCalc\cyl.rdb")
+    End Sub
+
+    Private Sub btn_Cancel_Click(sender As System.Object, e As System.EventArgs) Handles btn_Cancel.Click
+        bExit_OK = True
+        Me.Close()
+    End Sub
+
+    Private Sub btn_OK_Click(sender As System.Object, e As System.EventArgs) Handles btn_OK.Click
+        bExit_OK = True
+        Me.Close()
+    End Sub
+
+    Private Sub frm_basic_iupdate_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If bExit_OK = False Then e.Cancel = True
+    End Sub
+
+
+    Private Sub LanguageSet()
+        Me.Text = sLX_General(1)
+
+        btn_OK.Text = sLX_General(10)
+        btn_Cancel.Text = sLX_General(11)
+
+        lbl_Head.Text = sLX_DB_Update(1)
+        btn_Update.Text = sLX_DB_Update(2)
+        lbl_Confirmation.Text = sLX_DB_Update(3)
+
+    End Sub
+End Class

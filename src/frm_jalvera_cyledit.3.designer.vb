@@ -1,0 +1,4 @@
+Partial Class frm_jalvera_cyledit
+    Inherits System.Windows.Forms.Form
+
+End Class

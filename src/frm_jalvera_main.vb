@@ -1,0 +1,83 @@
+Imports System.IO              'must bee imported to get access to StreamReader / StreamWriter
+Imports VB = Microsoft.VisualBasic
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frm_jalvera_main
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Every control field here is Nothing until InitializeComponent assigns it, so any setup that
+    ''' touches a control must come after this call.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' The Finally guarantees that the base form is disposed even if releasing the component
+        ' container throws, so the window handle and the controls are never left behind.
+        Try
+            ' Components are released only when disposing is True, that is on an explicit Dispose
+            ' call. On the finalizer path those managed objects may already have been finalized.
+            ' AndAlso skips the call when no component ever needed the container and components is
+            ' still Nothing.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' This base call must stay last: it runs only after the container has been released,
+            ' and it runs on both the explicit and the finalizer path.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents ts_RecAdd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ts_RecCopy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ts_RecEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ts_RecDel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ts_Tool_Derf As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents picEmpty As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripStatusLabel_Count As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ms_Edit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ms_RecAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ms_RecCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ms_RecEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ms_RecDel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel_Result As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Qges_LH As System.Windows.Forms.Panel
+    Friend WithEvents Label_JALVERA_Qges As System.Windows.Forms.Label
+    Friend WithEvents ULabel_Q As System.Windows.Forms.Label
+    Friend WithEvents Label_Result1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Unit_Q As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTip_Unit_Q As System.Windows.Forms.ToolTip
+    Friend WithEvents ms_Extra As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ms_Tool_Derf As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ts_Tool_Knickung As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ms_Tool_Knickung As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ts_Tool_UnitConv As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ms_Tool_UnitConv As System.Windows.Forms.ToolStripMenuItem
+
+#Region "Form Level Variables"
+
+    ''' <summary>
+    ''' The bound 9999 is the highest index, not the count, so this array holds 10000 slots, 0 to
+    ''' 9999. Every slot stays Nothing until a bitmap is assigned, so any reader has to check for
+    ''' Nothing first. Being Protected, derived forms can fill and read it too.
+    ''' </summary>
+    Protected JALVERA_AuswahlBitmap(9999) As Bitmap            'Selection form pictures
+    ''' <summary>
+    ''' Like the array slots, this stays Nothing until assigned, so it must be checked before it is
+    ''' drawn or disposed.
+    ''' </summary>
+    Protected EmptyBitmap As Bitmap
+#End Region
+End Class
