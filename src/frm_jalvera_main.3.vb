@@ -79,24 +79,24 @@ MySkip:
 
 #Region "Cylinders"
 
-    Private Sub ms_RecAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ms_RecAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_RecAdd.Click
         ' CylEdit reads the mode from iCylEditMode, so the mode must be set before the call: 1
         ' add, 2 copy, 3 edit.
         iCylEditMode = 1
         CylEdit()
     End Sub
 
-    Private Sub ms_RecCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ms_RecCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_RecCopy.Click
         iCylEditMode = 2
         CylEdit()
     End Sub
 
-    Private Sub ms_RecEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ms_RecEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_RecEdit.Click
         iCylEditMode = 3
         CylEdit()
     End Sub
 
-    Private Sub ms_RecDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ms_RecDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_RecDel.Click
         CylDel()
     End Sub
 
@@ -120,17 +120,17 @@ MySkip:
 
 #Region "Tool"
 
-    Private Sub ms_Tool_Derf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ms_Tool_Derf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_Tool_Derf.Click
         iToolStart = 0
         frm_jalvera_tool_derf.ShowDialog()
     End Sub
 
-    Private Sub ms_Tool_Knickung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ms_Tool_Knickung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_Tool_Knickung.Click
         iToolStart = 0
         frm_jalvera_tool_knickung.ShowDialog()
     End Sub
 
-    Private Sub ms_Tool_UnitConv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ms_Tool_UnitConv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_Tool_UnitConv.Click
         iToolStart = 0
         frm_jalvera_tool_unitconv.ShowDialog()
     End Sub
@@ -249,17 +249,17 @@ MySkip:
         Fill_DG_JALVERA()
     End Sub
 
-    Private Sub ts_Tool_Derf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ts_Tool_Derf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_Tool_Derf.Click
         iToolStart = 0
         frm_jalvera_tool_derf.ShowDialog()
     End Sub
 
-    Private Sub ts_Tool_Knickung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ts_Tool_Knickung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_Tool_Knickung.Click
         iToolStart = 0
         frm_jalvera_tool_knickung.ShowDialog()
     End Sub
 
-    Private Sub ts_Tool_UnitConv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ts_Tool_UnitConv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_Tool_UnitConv.Click
         iToolStart = 0
         frm_jalvera_tool_unitconv.ShowDialog()
     End Sub

@@ -302,7 +302,7 @@ Partial Public Class frm_jalvera_main
         End With
 
     End Sub
-    Private Sub ComboBox_Unit_Q_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Unit_Q_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Unit_Q.SelectedIndexChanged
 
         With ComboBox_Unit_Q
             ' Converts back to the 1-based unit index. The grid is refilled so headers and values
@@ -343,6 +343,7 @@ Partial Public Class frm_jalvera_main
             ' Setting ColumnCount to 0 drops every column so they can be rebuilt with the current
             ' unit headers.
             .RowCount = 1
+            .CurrentCell = Nothing
             .ColumnCount = 0
             .Refresh()
 
@@ -556,19 +557,19 @@ Partial Public Class frm_jalvera_main
 
     End Sub
 #End Region
-    Private Sub ts_RecAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ts_RecAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_RecAdd.Click
         iCylEditMode = 1
         CylEdit()
     End Sub
-    Private Sub ts_RecCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ts_RecCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_RecCopy.Click
         iCylEditMode = 2
         CylEdit()
     End Sub
-    Private Sub ts_RecEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ts_RecEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_RecEdit.Click
         iCylEditMode = 3
         CylEdit()
     End Sub
-    Private Sub ts_RecDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ts_RecDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_RecDel.Click
         CylDel()
     End Sub
     Private Sub CylEdit()

@@ -198,7 +198,7 @@ Partial Public Class frm_jalvera_main
     ''' Windows Forms raises DrawItem only when the combo box's DrawMode is an owner-draw mode. Each
     ''' call paints the background and the text of one item.
     ''' </summary>
-    Private Sub ComboBox_Unit_Q_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub ComboBox_Unit_Q_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Unit_Q.DrawItem
 
         ' Hintergrund zeichnen
         ' Beachte: e.DrawBackground zeichnet eine weiße Fläche, sofern

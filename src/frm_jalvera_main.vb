@@ -80,4 +80,83 @@ Partial Public Class frm_jalvera_main
     ''' </summary>
     Protected EmptyBitmap As Bitmap
 #End Region
+#Region "Form Events"
+
+    Private Sub frm_jalvera_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        bStart = True
+
+        'the user's data folder gets the program's data where it has none yet
+        CopyFolder(Application.StartupPath & "\data", sAppDataFolder & "\PneumaCalc", True, False)
+        Ini_Load(sAppDataFolder & "\PneumaCalc\jalvera.ini")
+        Cyl_Load(sAppDataFolder & "\PneumaCalc\cyl.rdb")
+
+        Trial_Check()
+        If iDateDiff >= 1 Then
+            BASIC_Activating()
+        Else
+            BASIC_Deactivating()
+        End If
+
+        Language_Set()
+        frm_jalvera_intro.Show()
+
+        Fill_Combo_Unit_Q()
+
+        If bLoadLast And FileExists(sRecent4(0)) Then
+            JALVERA_Load(sRecent4(0))
+        Else
+            JALVERA_Load(Application.StartupPath & "\data\default.jalvera")
+        End If
+
+        bStart = False
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ToolStripStatusLabel_Date.Text = Now.ToShortDateString()
+        ToolStripStatusLabel_Time.Text = Now.ToLongTimeString()
+    End Sub
+
+#End Region
+
+#Region "Status bar and toolbar"
+
+    Public Sub SB_Manager()
+        ' Same rule as the cylinder dialog: up to 6 decimals as a number, from 7 on the text entry 6.
+        If iDec < 7 Then
+            ToolStripStatusLabel_DS.Text = sLX_Main_Header_Label_Buttons(5) & iDec.ToString
+        Else
+            ToolStripStatusLabel_DS.Text = sLX_Main_Header_Label_Buttons(5) & sLX_Main_Header_Label_Buttons(6)
+        End If
+
+        ToolStripStatusLabel_Auswahl.Text = sLX_Main_Header_Label_Buttons(2) & iDB_Index.ToString & " / " & iDB_Count.ToString
+        ToolStripStatusLabel_Count.Text = sLX_Main_Header_Label_Buttons(3) & iDB_Count.ToString
+    End Sub
+
+    Public Sub TB_Manager()
+        Select Case iDec
+            Case 0
+                ts_DecMinus.Enabled = False
+            Case 1, 2, 3, 4, 5, 6
+                ts_DecMinus.Enabled = True
+                ts_DecPlus.Enabled = True
+            Case 7
+                ts_DecPlus.Enabled = False
+        End Select
+
+        ' An expired program keeps what BASIC_Deactivating switched off.
+        If bExpired Then Exit Sub
+
+        ts_SaveFile.Enabled = bProjectChanged
+        ms_SaveFile.Enabled = bProjectChanged
+        ts_RecAdd.Enabled = (iDB_Count < iDB_CountMax)
+        ms_RecAdd.Enabled = ts_RecAdd.Enabled
+        ts_RecCopy.Enabled = (iDB_Count > 0 And iDB_Count < iDB_CountMax)
+        ms_RecCopy.Enabled = ts_RecCopy.Enabled
+        ts_RecEdit.Enabled = (iDB_Count > 0)
+        ms_RecEdit.Enabled = ts_RecEdit.Enabled
+        ts_RecDel.Enabled = (iDB_Count > 0)
+        ms_RecDel.Enabled = ts_RecDel.Enabled
+    End Sub
+
+#End Region
 End Class

@@ -146,7 +146,7 @@ Module mdl_basic_io
 
         Dim sFileName As String
         For Each s As String In System.IO.Directory.GetFiles(sSrcPath)
-            sFileName = s.Substring(s.LastIndexOf("\") + 1)
+            sFileName = System.IO.Path.GetFileName(s)
             ' With bOverWrite False, files already in the destination are left unchanged.
             If (bOverWrite = True) Or (System.IO.File.Exists(sDestPath & "\" & sFileName) = False) Then
                 System.IO.File.Copy(s, sDestPath & "\" & sFileName, True)
@@ -159,7 +159,7 @@ Module mdl_basic_io
                 ' Skips the destination when it lies directly inside the source, so the copy is
                 ' not copied into itself.
                 If s <> sDestPath Then
-                    sFolderName = s.Substring(s.LastIndexOf("\") + 1)
+                    sFolderName = System.IO.Path.GetFileName(s)
                     CopyFolder(s, sDestPath & "\" & sFolderName, True, bOverWrite)
                 End If
             Next
