@@ -66,10 +66,15 @@ Module mdl_basic_ini
 
         sLanguage = "ger"
         iDec = 2
+        bLoadLast = False
+        bSetAutoUpdateCheck = False
         iUnit_Q_Index = 1
         iUnit_C_Index = 1
         iUnit_P_IndexI = 3
         iUnit_P_IndexR = 2
+        For i = 0 To 3
+            sRecent4(i) = ""
+        Next i
         For i = 1 To 22
             iMain_ColWidth(i) = 120
         Next i
