@@ -217,15 +217,15 @@ MySkip:
         End
     End Sub
 
-    Private Sub ts_NewProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_NewProject.Click
+    Private Sub ts_NewProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_NewProject.Click, ms_NewProject.Click
         JALVERA_NewProject()
     End Sub
 
-    Private Sub ts_OpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_OpenFile.Click
+    Private Sub ts_OpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_OpenFile.Click, ms_OpenFile.Click
         JALVERA_OpenFileDialog()
     End Sub
 
-    Private Sub ts_SaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_SaveFile.Click
+    Private Sub ts_SaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_SaveFile.Click, ms_SaveFile.Click
         JALVERA_FastSave()
     End Sub
 

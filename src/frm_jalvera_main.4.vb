@@ -22,12 +22,8 @@ Partial Public Class frm_jalvera_main
                 'if user clicks "OK"
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                    sJALVERA_FileNameFull = .FileName
-                    'get the "short" version of the file name
-                    sJALVERA_FileNameShort = System.IO.Path.GetFileName(sJALVERA_FileNameFull)
-
-                    'load the project into the page
-                    JALVERA_Load(sJALVERA_FileNameFull)
+                    'load the project into the page; it sets the file names when the file is a project
+                    JALVERA_Load(.FileName)
 
                 End If
 

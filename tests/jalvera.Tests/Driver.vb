@@ -39,6 +39,7 @@ Public Module Driver
         Next
         Handlers.Clear()
         Messages.Clear()
+        Suggested.Clear()
         If bFresh AndAlso Directory.Exists(UserData) Then Directory.Delete(UserData, True)
         Main.Show()
         Application.DoEvents()
@@ -60,6 +61,22 @@ Public Module Driver
                     End Sub)
     End Sub
 
+    ''' <summary>The file names that the answered file dialogs suggested.</summary>
+    Public ReadOnly Suggested As New List(Of String)
+
+    ''' <summary>
+    ''' Queues the answer to the next file dialog: types the file name and presses Save or Open,
+    ''' or presses Cancel when the name is Nothing.
+    ''' </summary>
+    Public Sub AnswerFileDialog(ByVal sFile As String)
+        OnNextModal(Sub(d)
+                        Dim cbo As ComboBox = d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                        Suggested.Add(cbo.Text)
+                        cbo.Text = sFile
+                        d.Controls.OfType(Of Button)().First(Function(b) If(sFile Is Nothing, b.Text = "Cancel", b.Text = "Save" OrElse b.Text = "Open")).PerformClick()
+                    End Sub)
+    End Sub
+
     ''' <summary>True when every queued modal window has been answered.</summary>
     Public ReadOnly Property AllAnswered As Boolean
         Get
@@ -73,12 +90,18 @@ Public Module Driver
             Handled.Clear()
             Exit Sub
         End If
-        ' A dialog's default instance is shown again after it was closed.
-        Handled.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible AndAlso Not Handled.Contains(f) Then
                 Handled.Add(f)
-                Handlers.Dequeue()(f)
+                ' A dialog's default instance may be shown again before the next tick.
+                AddHandler f.VisibleChanged, Sub(o, ev) If Not f.Visible Then Handled.Remove(f)
+                Try
+                    Handlers.Dequeue()(f)
+                Catch ex As Exception
+                    ' An answer that fails closes the window, so that the test goes on and fails.
+                    Messages.Add("answer failed: " & ex.ToString)
+                    f.Close()
+                End Try
                 Exit Sub
             End If
         Next

@@ -100,10 +100,6 @@ Public Class MainWindowTests
         Assert.That(f.Label_JALVERA_Qges.Text, [Is].EqualTo(Math.Round(50579641.8 * 0.00006, 0).ToString))
     End Sub
 
-    ''' <summary>
-    ''' Exit ends the process, so each exit runs in a runner of its own (ExitChild) and this test
-    ''' reads what it left behind.
-    ''' </summary>
     <TestCase("ms_File_Exit")>
     <TestCase("ts_Exit")>
     Public Sub Exit_WritesTheIniFile(ByVal sItem As String)
@@ -111,21 +107,42 @@ Public Class MainWindowTests
         Dim sIni As String = Path.Combine(UserData, "jalvera.ini")
         Assert.That(File.Exists(sIni), [Is].False)
 
-        Dim sBin As String = Application.StartupPath
-        Dim p As Process = Process.Start(New ProcessStartInfo("mono", String.Format(
-            """{0}/nunit3-console.exe"" ""{0}/jalvera.Tests.dll"" --inprocess --noresult --noheader --where ""name == ExitChild"" --testparam:item={1}",
-            sBin, sItem)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
+        RunExitChild("item=" & sItem)
 
         Assert.That(File.ReadAllText(sIni), Does.Contain("decimals" & vbTab & "3"))
     End Sub
 
-    <Test, Explicit("run by Exit_WritesTheIniFile")>
+    ''' <summary>
+    ''' Exit ends the process, so each exit runs ExitChild in a runner of its own; the test then
+    ''' reads what it left behind.
+    ''' </summary>
+    Friend Shared Sub RunExitChild(ParamArray params() As String)
+        Dim sBin As String = Application.StartupPath
+        Dim sArgs As String = String.Format("""{0}/nunit3-console.exe"" ""{0}/jalvera.Tests.dll"" --inprocess --noresult --noheader --where ""name == ExitChild""", sBin)
+        For Each s As String In params
+            sArgs &= " ""--testparam:" & s & """"
+        Next
+        Dim p As Process = Process.Start(New ProcessStartInfo("mono", sArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the files given in "open" (separated by |), deletes the marked record when "del" is
+    ''' given, raises the decimals and exits with the item "item", answering the save prompt with
+    ''' "answer".
+    ''' </summary>
+    <Test, Explicit("run by RunExitChild")>
     Public Sub ExitChild()
         Dim f = StartProgram(False)
+        For Each sFile As String In TestContext.Parameters.Get("open", "").Split({"|"c}, StringSplitOptions.RemoveEmptyEntries)
+            AnswerFileDialog(sFile)
+            f.ms_OpenFile.PerformClick()
+        Next
+        If TestContext.Parameters.Exists("del") Then f.ts_RecDel.PerformClick()
         f.ts_DecPlus.PerformClick()
-        Dim item As Object = f.GetType().GetField("_" & TestContext.Parameters("item"),
+        AnswerMessage(If(TestContext.Parameters.Get("answer", "No") = "Yes", DialogResult.Yes, DialogResult.No))
+        Dim item As Object = f.GetType().GetField("_" & TestContext.Parameters.Get("item", "ms_File_Exit"),
             Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
         CallByName(item, "PerformClick", CallType.Method)
         Assert.Fail("the program did not end")
