@@ -266,7 +266,7 @@ Partial Public Class frm_jalvera_cyledit
         ' A missing or unreadable picture is caught and kept in CylError; the previous image stays
         ' in the picture box.
         Try
-            CylGFX = New Bitmap(Application.StartupPath & "\gfx\wicyl_" & sTemp_JALVERA_TypNr & ".bmp")
+            CylGFX = New Bitmap(IO.Path.Combine(Application.StartupPath, "gfx", "wicyl_" & sTemp_JALVERA_TypNr & ".bmp"))
             PictureBox_Cyl.Image = CylGFX
             PictureBox_Cyl.Refresh()
         Catch ex As Exception

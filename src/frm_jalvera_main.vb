@@ -100,6 +100,8 @@ Partial Public Class frm_jalvera_main
         Language_Set()
         frm_jalvera_intro.Show()
 
+        GFX_Load()
+
         Fill_Combo_Unit_Q()
 
         If bLoadLast And FileExists(sRecent4(0)) Then
@@ -109,6 +111,20 @@ Partial Public Class frm_jalvera_main
         End If
 
         bStart = False
+    End Sub
+
+    ''' <summary>
+    ''' Fills the pictures of the grid's image column: gfx\wicyl_XXXX.bmp under its key XXXX, the
+    ''' empty picture of picEmpty under every other key.
+    ''' </summary>
+    Private Sub GFX_Load()
+        EmptyBitmap = CType(picEmpty.ErrorImage, Bitmap)
+        For i As Integer = 0 To 9999
+            JALVERA_AuswahlBitmap(i) = EmptyBitmap
+        Next i
+        For Each sFile As String In IO.Directory.GetFiles(IO.Path.Combine(Application.StartupPath, "gfx"), "wicyl_*.bmp")
+            JALVERA_AuswahlBitmap(CInt(Val(Mid(IO.Path.GetFileNameWithoutExtension(sFile), 7, 4)))) = New Bitmap(sFile)
+        Next
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

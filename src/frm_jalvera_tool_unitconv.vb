@@ -15,7 +15,7 @@ Public Class frm_jalvera_tool_unitconv
         If iUnit_P_IndexR = 0 Then iUnit_P_IndexR = 2
 
         'Fill Arrows
-        Dim pic1 As New Bitmap(Application.StartupPath & "\gfx\arrow_greyblue.png")
+        Dim pic1 As New Bitmap(IO.Path.Combine(Application.StartupPath, "gfx", "arrow_greyblue.png"))
         Panel_Arrow.BackgroundImage = DirectCast(pic1, System.Drawing.Image)
         Panel_Arrow.Refresh()
 
@@ -25,7 +25,7 @@ Public Class frm_jalvera_tool_unitconv
                 If iDB_Count > 0 Then
                     iUnit_P_IndexI = 3
                     ' Val stops at a comma, so a comma decimal is turned into a dot first.
-                    dTool_UnitConv_PI = Val(Replace(sJALVERA(iDB_Index, 10), ",", "."))
+                    dTool_UnitConv_PI = Val(Replace(sJALVERA(iDB_Index, 15), ",", "."))
                 End If
 
             Case 1      'From ProCalc

@@ -196,7 +196,7 @@ Module mdl_basic_ini
 
         iCylType_Count = 0
         iRow = 1
-        Do While Replace(sDB_Field(iRow, 0), vbLf, "") = "type"
+        Do While sDB_Field(iRow, 0) = "type"
             iCylType_Count += 1
             i = iCylType_Count
             sCylHerst(i) = sDB_Field(iRow, 1)

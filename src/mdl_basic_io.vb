@@ -44,7 +44,7 @@ Module mdl_basic_io
         End If
 
         Erase sDB_IO_Field
-        sDB_IO_Field = My.Computer.FileSystem.ReadAllText(sFName, System.Text.Encoding.Default).Split(vbCrLf)
+        sDB_IO_Field = My.Computer.FileSystem.ReadAllText(sFName, System.Text.Encoding.Default).Split({vbCrLf, vbCr}, StringSplitOptions.None)
         ' This is the upper index of the raw split, with empty lines included. Stored rows are
         ' counted in iTrn and skip empty lines, so this value can exceed the last filled row.
         iDB_Field_ZeilenCount = UBound(sDB_IO_Field)

@@ -22,6 +22,7 @@ Public Module Driver
     Private ReadOnly Handlers As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
     Private WithEvents Ticker As New Timer With {.Interval = 30}
+    Private Unanswered As Date = Date.MaxValue
 
     Public ReadOnly Property Main As frm_jalvera_main
         Get
@@ -40,6 +41,7 @@ Public Module Driver
         Handlers.Clear()
         Messages.Clear()
         Suggested.Clear()
+        Ticker.Start()
         If bFresh AndAlso Directory.Exists(UserData) Then Directory.Delete(UserData, True)
         Main.Show()
         Application.DoEvents()
@@ -85,26 +87,38 @@ Public Module Driver
     End Property
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
-        If Handlers.Count = 0 Then
-            Ticker.Stop()
-            Handled.Clear()
-            Exit Sub
-        End If
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible AndAlso Not Handled.Contains(f) Then
+                Dim answer As Action(Of Form) = Sub(w) w.DialogResult = DialogResult.Cancel
+                If Handlers.Count = 0 Then
+                    ' A window that no step waits for is closed after a while, so that the test
+                    ' fails instead of hanging.
+                    If Unanswered = Date.MaxValue Then Unanswered = Now
+                    If Now < Unanswered.AddSeconds(2) Then Exit Sub
+                    Messages.Add("unanswered: " & f.Text)
+                Else
+                    answer = Handlers.Dequeue()
+                End If
+                Unanswered = Date.MaxValue
                 Handled.Add(f)
                 ' A dialog's default instance may be shown again before the next tick.
                 AddHandler f.VisibleChanged, Sub(o, ev) If Not f.Visible Then Handled.Remove(f)
-                Try
-                    Handlers.Dequeue()(f)
-                Catch ex As Exception
-                    ' An answer that fails closes the window, so that the test goes on and fails.
-                    Messages.Add("answer failed: " & ex.ToString)
-                    f.Close()
-                End Try
+                ' The answer runs from the message loop, not inside this tick, so that the timer
+                ' goes on ticking for the windows that the answer opens.
+                f.BeginInvoke(New Action(Sub() Answer_Run(answer, f)))
                 Exit Sub
             End If
         Next
+    End Sub
+
+    Private Sub Answer_Run(ByVal answer As Action(Of Form), ByVal f As Form)
+        Try
+            answer(f)
+        Catch ex As Exception
+            ' An answer that fails closes the window, so that the test goes on and fails.
+            Messages.Add("answer failed: " & ex.ToString)
+            f.Close()
+        End Try
     End Sub
 
     ''' <summary>Lets the message loop run until the condition holds or the time is up.</summary>
