@@ -175,4 +175,85 @@ Partial Public Class frm_jalvera_main
     End Sub
 
 #End Region
+#Region "Print"
+
+    ''' <summary>
+    ''' Draws one page of the report that JALVERA_Copy puts on the clipboard: title, description and
+    ''' total on the first page, then the parts list with the same columns, iResultsPerPage records
+    ''' a page, and "page n of m" at the foot of each page.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim r As Rectangle = e.MarginBounds
+        Dim y As Single = r.Top
+        Dim i As Integer
+
+        ' Draws in hundredths of an inch, the unit of MarginBounds; line heights are taken at 100
+        ' dpi. Mono's printer graphics counts in points and has no clip bounds: it is scaled.
+        If e.Graphics.VisibleClipBounds.IsEmpty Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+
+        Using fTitle As New Font("Arial", 14, FontStyle.Bold), fText As New Font("Arial", 9), fBold As New Font("Arial", 9, FontStyle.Bold), fTable As New Font("Arial", 7)
+            Dim h As Single = fText.GetHeight(100)
+
+            If iSeite = 1 Then
+                e.Graphics.DrawString(sLX_PrintProject(1), fTitle, Brushes.Black, r.Left, y)
+                y += fTitle.GetHeight(100) + h
+                e.Graphics.DrawString(sLX_PDescr(1), fBold, Brushes.Black, r.Left, y)
+                y += h
+                For i = 0 To 5
+                    e.Graphics.DrawString(sLX_PDescr(i + 2), fText, Brushes.Black, r.Left, y)
+                    e.Graphics.DrawString(Trim(Replace(sPDescr(i), vbLf, " ")), fText, Brushes.Black, r.Left + r.Width \ 4, y)
+                    y += h
+                Next i
+                y += h
+                e.Graphics.DrawString(sLX_PrintProject(7), fBold, Brushes.Black, r.Left, y)
+                y += h
+                e.Graphics.DrawString(Trim(Label_Result1.Text) & "  " & Label_JALVERA_Qges.Text & " " & Trim(ULabel_Q.Text), fText, Brushes.Black, r.Left, y)
+                y += 2 * h
+                e.Graphics.DrawString(sLX_PrintProject(8), fBold, Brushes.Black, r.Left, y)
+                y += h
+            End If
+
+            y = Print_TableLine(e.Graphics, fTable, r, y, PrintColumns.Select(Function(c) DataGridView_JALVERA.Columns(c).HeaderText))
+            For i = 1 To iResultsPerPage
+                If iPrintResultCounter >= iDB_Count Then Exit For
+                y = Print_TableLine(e.Graphics, fTable, r, y, PrintColumns.Select(Function(c) DataGridView_JALVERA.Rows(iPrintResultCounter).Cells(c).Value.ToString))
+                iPrintResultCounter += 1
+            Next i
+
+            e.Graphics.DrawString(sLX_PrintProject(4) & Today.ToShortDateString, fTable, Brushes.Black, r.Left, r.Bottom - h)
+            e.Graphics.DrawString(sLX_PrintProject(2) & iSeite.ToString & sLX_PrintProject(3) & iSeitenAnz.ToString, fText, Brushes.Black, r.Right - r.Width \ 4, r.Bottom - h)
+        End Using
+
+        e.HasMorePages = (iPrintResultCounter < iDB_Count)
+        If e.HasMorePages Then
+            iSeite += 1
+        Else
+            ' The preview runs the document again when it prints, so it starts at page 1 once more.
+            iSeite = 1
+            iPrintResultCounter = 0
+        End If
+    End Sub
+
+    ''' <summary>The grid columns that the report shows, the same as JALVERA_Copy takes.</summary>
+    Private ReadOnly PrintColumns() As Integer = {1, 2, 11, 12, 15, 16, 17, 18, 19, 20, 21, 22}
+    Private ReadOnly PrintColumnWidths() As Integer = {4, 4, 8, 10, 5, 5, 5, 8, 8, 8, 8, 10}
+
+    Private Function Print_TableLine(ByVal g As Graphics, ByVal f As Font, ByVal r As Rectangle, ByVal y As Single, ByVal sTexts As IEnumerable(Of String)) As Single
+        Dim x As Single = r.Left
+        Dim j As Integer = 0
+        For Each s As String In sTexts
+            Dim w As Single = r.Width * PrintColumnWidths(j) / PrintColumnWidths.Sum()
+            ' A text that is wider than its column is cut (a layout rectangle clips the rest of
+            ' the page away in Mono's printing).
+            Do While s.Length > 1 AndAlso g.MeasureString(s, f).Width > w - 2
+                s = s.Substring(0, s.Length - 1)
+            Loop
+            g.DrawString(s, f, Brushes.Black, x, y)
+            x += w
+            j += 1
+        Next
+        Return y + f.GetHeight(100) + 2
+    End Function
+
+#End Region
 End Class
