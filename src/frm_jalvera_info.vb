@@ -1,10 +1,6 @@
 Public Class frm_jalvera_info
 
     Private Sub frm_jalvera_info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim a As Integer
-        Dim s As String
-        Dim i As Integer
-
         sFName = sAppDataFolder & "\PneumaCalc\rpcreg.ini"
         ' Rows 0 to 3 are read from column 1 of the tab-separated file.
         Call DB_Load(sFName, vbTab)
@@ -12,23 +8,7 @@ Public Class frm_jalvera_info
         sKdNr = sDB_Field(1, 1)
         sLicenseKey = sDB_Field(2, 1)
         sLicenseDate = sDB_Field(3, 1)
-        sLicenseDate2 = ""
-        ' Only a date of exactly 10 characters is decoded; any other length, including empty,
-        ' shows "-".
-        If sLicenseDate.Length = 10 Then
-            For i = 1 To 10
-                s = Mid(sLicenseDate, i, 1)
-                ' Each stored character is shifted down by 17 code points, so "A" (65) becomes "0"
-                ' (48).
-                a = Asc(s) - 17
-                ' Positions 3 and 6 always become "." (46), whatever is stored there.
-                If i = 3 Then a = 46 ' "." in Datum
-                If i = 6 Then a = 46 ' nochmal "." in Datum
-                sLicenseDate2 = sLicenseDate2 & Chr(a)
-            Next i
-        Else
-            sLicenseDate2 = "-"
-        End If
+        License_DateDecode()
 
         ' Must run after sLicenseDate2 is set, because Language_Set shows it.
         Call Language_Set()

@@ -32,6 +32,8 @@ Public Class frm_jalvera_intro
         End If
 
         ' 3500 ms gives about 3.5 seconds before the form closes itself; a click closes it sooner.
+        ' The timer of an earlier showing may still run; it starts again from 3.5 s.
+        Timer1.Stop()
         Timer1.Interval = 3500
         Timer1.Start()
 

@@ -91,14 +91,17 @@ Partial Public Class frm_jalvera_main
         Cyl_Load(sAppDataFolder & "\PneumaCalc\cyl.rdb")
 
         Trial_Check()
-        If iDateDiff >= 1 Then
+        License_Load()
+        If bShareware = False Then
+            If bLic_STE_Expired Then BASIC_Deactivating() Else XHideActivate()
+        ElseIf iDateDiff >= 1 Then
             BASIC_Activating()
         Else
             BASIC_Deactivating()
         End If
 
         Language_Set()
-        frm_jalvera_intro.Show()
+        frm_jalvera_intro.ShowDialog()
 
         GFX_Load()
 

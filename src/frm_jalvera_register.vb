@@ -54,102 +54,11 @@ Public Class frm_jalvera_register
     Private Sub btn_Apply_Click(ByVal sender As System.Object, _
                                ByVal e As System.EventArgs) _
                                Handles btn_Apply.Click
-        sProductID = "JALVERA"
         sKdName = txt_KdName.Text
         sKdNr = txt_KdNr.Text
         ' Joined without separators: 15 characters when all three boxes are full.
         sLicenseKey = txt_Key1.Text + txt_Key2.Text + txt_Key3.Text
-        iRegErrNr = 0
-        If (sKdName.Length < 1) Then
-            iRegErrNr = 1
-        Else
-            ' Pads with spaces, then cuts to exactly 7 characters, e.g. "Meier" becomes "Meier  "
-            ' and "Schneiderei" becomes "Schneid".
-            sKdName7 = sKdName + "       "
-            sKdName7 = Mid(sKdName7, 1, 7)
-            ' With MaxLength 5 on the box, this means exactly five digits.
-            If (sKdNr.Length < 5) Then
-                iRegErrNr = 2
-            Else
-
-                iLKey = sKey(2).Length
-                iPass = 0
-Passchk:
-                ' Rebuilt on every pass because sProdKey is overwritten with the mapped key
-                ' further down. "JALVERA" + 7 name characters + 5 digits gives the 15 characters the
-                ' loops below expect.
-                sProdKey = sProductID + sKdName7 + sKdNr
-                Dim sStr1, sStr2 As String
-                ' Rotates sKey(2) right by iPass characters. Pass 0 leaves it unchanged; with a
-                ' length of 80 and iPass 3, the last 3 characters move to the front. sKey(2) must
-                ' be at least 74 long, the largest rotation used, or Substring throws.
-                sStr1 = sKey(2).Substring(iLKey - iPass, iPass)
-                sStr2 = sKey(2).Substring(0, iLKey - iPass)
-                sXKey = sStr1 + sStr2
-                iPass = iPass + 1
-                ' iPass is already incremented here, so sLicNr is the 1-based pass number. Str
-                ' adds a leading space, which Val ignores further down.
-                sLicNr = Str(iPass)
-
-                sErfKey = ""
-                Dim x As Integer
-                ' Each product character is replaced by the character of the rotated key at the
-                ' same position it has in sKey(1). A character missing from sKey(1) adds nothing,
-                ' and a repeated one adds more than one, so sErfKey can end up longer or shorter
-                ' than 15.
-                For x = 1 To 15
-                    Dim y As Integer
-                    For y = 1 To Len(sKey(1))
-                        If (Mid(sProdKey, x, 1) = Mid(sKey(1), y, 1)) Then
-                            sErfKey = sErfKey + Mid(sXKey, y, 1)
-                        End If
-                    Next
-                Next
-
-                sProdKey = sErfKey
-                sErfKey = ""
-                ' Fixed reordering of the 15 mapped characters. Mid past the end returns an empty
-                ' string, so a short sErfKey yields a shorter result instead of an error.
-                sErfKey = sErfKey + Mid(sProdKey, 6, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 3, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 9, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 11, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 5, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 1, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 10, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 13, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 2, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 15, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 12, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 4, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 8, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 14, 1)
-                sErfKey = sErfKey + Mid(sProdKey, 7, 1)
-
-                Dim x1 As Integer
-                    ' Any single mismatched position rejects this pass. A short entered code
-                    ' compares as empty strings at the missing positions.
-                    For x1 = 1 To 15
-                        If Mid(sErfKey, x1, 1) = Mid(sLicenseKey, x1, 1) Then
-                        Else
-                            iRegErrNr = 9
-                        End If
-                    Next
-
-                ' Retries with the next rotation. After 75 failed passes the code is rejected with
-                ' error 9.
-                If iRegErrNr = 9 Then
-                    If (iPass = 75) Then
-                        'wrong key
-                    Else
-                        ' Cleared so the next pass starts without the previous mismatch.
-                        iRegErrNr = 0
-                        GoTo Passchk
-                    End If
-                End If
-
-            End If
-        End If
+        License_Check()
 
         If iRegErrNr = 0 Then
 

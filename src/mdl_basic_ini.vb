@@ -10,9 +10,14 @@ Module mdl_basic_ini
     Public iDB_FileVersion As Integer
     Public bSetAutoUpdateCheck As Boolean, bUpdateCheck_manuell As Boolean, bUpdateCheck_ShowMessage As Boolean
 
-    ' Licence check (frm_jalvera_register)
-    Public sKey(2) As String
-    Public sTXT_KdName As String, sTXT_KdNr As String, sTXT_Key As String
+    ' Licence check (frm_jalvera_register): a character of the product string at position y of
+    ' sKey(1) is replaced by the character at y of sKey(2) rotated by the pass number.
+    Public sKey() As String = {"", " ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyzÄÖÜäöüß0123456789.-&",
+                               "WH5R67V8IOE9QF8SCP9G704J2VSE7DMQ3YJ2XF09P8OPLUF155H4EJWRDQF5T3C0ID07URL2SWNTF3CS"}
+    ' The characters that the register dialog's boxes take, each with Backspace.
+    Public sTXT_KdName As String = " ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyzÄÖÜäöüß0123456789.-&" & Chr(8)
+    Public sTXT_KdNr As String = "0123456789" & Chr(8)
+    Public sTXT_Key As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ0123456789" & Chr(8)
     Public sProductID As String, sKdName7 As String, sProdKey As String, sXKey As String, sErfKey As String
     Public iLKey As Integer, iPass As Integer, iRegErrNr As Integer, sLicNr As String
     Public bRegSuccess As Boolean, bLicWriteError As Boolean, bLic_STE_CheckError As Boolean, bLic_STE_Expired As Boolean
@@ -260,9 +265,200 @@ Module mdl_basic_ini
 
 #End Region
 
-#Region "Later"
-    Public Sub SW_Register()
+#Region "Licence"
+
+    ''' <summary>
+    ''' Reads the licence file rpcreg.ini at the start; a first start writes it with empty name,
+    ''' number and key. The program is registered (bShareware False) only when the stored key passes
+    ''' License_Check; a company licence (number 71) has expired once its date has passed.
+    ''' </summary>
+    Public Sub License_Load()
+        Dim sFile As String = sAppDataFolder & "\PneumaCalc\rpcreg.ini"
+        Dim dDate As Date
+
+        bShareware = True
+        bLic_STE_Expired = False
+        If FileExists(sFile) = False Then
+            sKdName = ""
+            sKdNr = ""
+            sLicenseKey = ""
+            sLicNr = ""
+            SW_Register()
+        End If
+
+        ReDim sDB_Field(19999, 99)
+        DB_Load(sFile, vbTab)
+        sKdName = sDB_Field(0, 1) & ""
+        sKdNr = sDB_Field(1, 1) & ""
+        sLicenseKey = sDB_Field(2, 1) & ""
+        sLicenseDate = sDB_Field(3, 1) & ""
+        License_DateDecode()
+
+        License_Check()
+        If iRegErrNr <> 0 Then
+            sLicNr = ""
+            Exit Sub
+        End If
+        bShareware = False
+        If Val(sLicNr) = 71 Then
+            bLic_STE_Expired = Not (Date.TryParseExact(sLicenseDate2, "dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture,
+                                                       Globalization.DateTimeStyles.None, dDate) AndAlso dDate >= Today)
+        End If
     End Sub
+
+    ''' <summary>
+    ''' Writes rpcreg.ini in the layout frm_jalvera_info reads: name, customer number, key and
+    ''' licence date in column 1 of rows 0 to 3. A company licence (71) runs for a year from today;
+    ''' its date is stored as frm_jalvera_info decodes it. bLicWriteError tells that the file could
+    ''' not be written.
+    ''' </summary>
+    Public Sub SW_Register()
+        Dim sFile As String = sAppDataFolder & "\PneumaCalc\rpcreg.ini"
+
+        sLicenseDate = ""
+        If Val(sLicNr) = 71 Then
+            For Each c As Char In Today.AddYears(1).ToString("dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture)
+                sLicenseDate = sLicenseDate & Chr(Asc(c) + 17)
+            Next
+        End If
+
+        ReDim sDB_Field(19999, 99)
+        Ini_Row(0, "name", sKdName)
+        Ini_Row(1, "customer", sKdNr)
+        Ini_Row(2, "key", sLicenseKey)
+        Ini_Row(3, "date", sLicenseDate)
+        DB_Save(sFile, vbTab, 3, 1)
+        bLicWriteError = Not (FileExists(sFile) AndAlso IO.File.ReadAllText(sFile).Contains(vbTab & sLicenseKey & vbCrLf))
+    End Sub
+
+    ''' <summary>
+    ''' The licence check of the register dialog and of the start: checks sKdName, sKdNr and
+    ''' sLicenseKey against the key tables; iRegErrNr stays 0 when the key fits (sLicNr is then the
+    ''' licence number), else it is 1 (no name), 2 (customer number too short) or 9 (wrong key).
+    ''' </summary>
+    Public Sub License_Check()
+        sProductID = "JALVERA"
+        iRegErrNr = 0
+        If (sKdName.Length < 1) Then
+            iRegErrNr = 1
+        Else
+            ' Pads with spaces, then cuts to exactly 7 characters, e.g. "Meier" becomes "Meier  "
+            ' and "Schneiderei" becomes "Schneid".
+            sKdName7 = sKdName + "       "
+            sKdName7 = Mid(sKdName7, 1, 7)
+            ' With MaxLength 5 on the box, this means exactly five digits.
+            If (sKdNr.Length < 5) Then
+                iRegErrNr = 2
+            Else
+
+                iLKey = sKey(2).Length
+                iPass = 0
+Passchk:
+                ' Rebuilt on every pass because sProdKey is overwritten with the mapped key
+                ' further down. "JALVERA" + 7 name characters + 5 digits gives the 15 characters the
+                ' loops below expect.
+                sProdKey = sProductID + sKdName7 + sKdNr
+                Dim sStr1, sStr2 As String
+                ' Rotates sKey(2) right by iPass characters. Pass 0 leaves it unchanged; with a
+                ' length of 80 and iPass 3, the last 3 characters move to the front. sKey(2) must
+                ' be at least 74 long, the largest rotation used, or Substring throws.
+                sStr1 = sKey(2).Substring(iLKey - iPass, iPass)
+                sStr2 = sKey(2).Substring(0, iLKey - iPass)
+                sXKey = sStr1 + sStr2
+                iPass = iPass + 1
+                ' iPass is already incremented here, so sLicNr is the 1-based pass number. Str
+                ' adds a leading space, which Val ignores further down.
+                sLicNr = Str(iPass)
+
+                sErfKey = ""
+                Dim x As Integer
+                ' Each product character is replaced by the character of the rotated key at the
+                ' same position it has in sKey(1). A character missing from sKey(1) adds nothing,
+                ' and a repeated one adds more than one, so sErfKey can end up longer or shorter
+                ' than 15.
+                For x = 1 To 15
+                    Dim y As Integer
+                    For y = 1 To Len(sKey(1))
+                        If (Mid(sProdKey, x, 1) = Mid(sKey(1), y, 1)) Then
+                            sErfKey = sErfKey + Mid(sXKey, y, 1)
+                        End If
+                    Next
+                Next
+
+                sProdKey = sErfKey
+                sErfKey = ""
+                ' Fixed reordering of the 15 mapped characters. Mid past the end returns an empty
+                ' string, so a short sErfKey yields a shorter result instead of an error.
+                sErfKey = sErfKey + Mid(sProdKey, 6, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 3, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 9, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 11, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 5, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 1, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 10, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 13, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 2, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 15, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 12, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 4, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 8, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 14, 1)
+                sErfKey = sErfKey + Mid(sProdKey, 7, 1)
+
+                Dim x1 As Integer
+                    ' Any single mismatched position rejects this pass. A short entered code
+                    ' compares as empty strings at the missing positions.
+                    For x1 = 1 To 15
+                        If Mid(sErfKey, x1, 1) = Mid(sLicenseKey, x1, 1) Then
+                        Else
+                            iRegErrNr = 9
+                        End If
+                    Next
+
+                ' Retries with the next rotation. After 75 failed passes the code is rejected with
+                ' error 9.
+                If iRegErrNr = 9 Then
+                    If (iPass = 75) Then
+                        'wrong key
+                    Else
+                        ' Cleared so the next pass starts without the previous mismatch.
+                        iRegErrNr = 0
+                        GoTo Passchk
+                    End If
+                End If
+
+            End If
+        End If
+    End Sub
+
+    ''' <summary>Decodes the stored licence date sLicenseDate into sLicenseDate2 ("-" when there is none).</summary>
+    Public Sub License_DateDecode()
+        Dim a As Integer
+        Dim s As String
+        Dim i As Integer
+
+        sLicenseDate2 = ""
+        ' Only a date of exactly 10 characters is decoded; any other length, including empty,
+        ' shows "-".
+        If sLicenseDate.Length = 10 Then
+            For i = 1 To 10
+                s = Mid(sLicenseDate, i, 1)
+                ' Each stored character is shifted down by 17 code points, so "A" (65) becomes "0"
+                ' (48).
+                a = Asc(s) - 17
+                ' Positions 3 and 6 always become "." (46), whatever is stored there.
+                If i = 3 Then a = 46 ' "." in Datum
+                If i = 6 Then a = 46 ' nochmal "." in Datum
+                sLicenseDate2 = sLicenseDate2 & Chr(a)
+            Next i
+        Else
+            sLicenseDate2 = "-"
+        End If
+    End Sub
+
+#End Region
+
+#Region "Later"
     Public Sub Order_Load()
     End Sub
     Public Sub Order_Save()

@@ -43,6 +43,8 @@ Public Module Driver
         Suggested.Clear()
         Ticker.Start()
         If bFresh AndAlso Directory.Exists(UserData) Then Directory.Delete(UserData, True)
+        ' the intro at the start closes on a click
+        OnNextModal(Sub(f) f.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty}))
         Main.Show()
         Application.DoEvents()
         Return Main
