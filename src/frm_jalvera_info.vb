@@ -37,13 +37,13 @@ Public Class frm_jalvera_info
     Private Sub llbl_email_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbl_Email.LinkClicked
         Dim s As String
         s = "mailto:info@vendor.example"
-        Call Process.Start(s)
+        Call BASIC_Open(s)
     End Sub
 
     Private Sub llbl_Web_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbl_Web.LinkClicked
         Dim s As String
         s = "http://www.vendor.example"
-        Call Process.Start(s)
+        Call BASIC_Open(s)
     End Sub
 
 

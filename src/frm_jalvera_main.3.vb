@@ -168,7 +168,7 @@ MySkip:
 
     Private Sub ms_Help_Homepage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_Help_Homepage.Click
         bUpdateCheck_manuell = True
-        System.Diagnostics.Process.Start("http://www.vendor-homepage.example")
+        BASIC_Open("http://www.vendor-homepage.example")
     End Sub
 
     Private Sub ms_Help_CheckVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_Help_CheckVersion.Click

@@ -134,7 +134,7 @@ Partial Public Class frm_jalvera_orderform
     End Sub
 
     Private Sub btn_PriceList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_PriceList.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/info/pricelist_ger.html")
+        BASIC_Open("http://www.vendor.example/info/pricelist_ger.html")
     End Sub
 
     Private Sub btn_OrderForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_OrderForm.Click
@@ -418,7 +418,7 @@ LBL_EXIT:
             AddMailParam(sAllParam, "body=" & sBody.Replace("%", "%25").Replace("&", "%26").Replace("#", "%23").Replace(vbLf, "%0a").Replace(vbCr, "%0d"))
         End If
 
-        System.Diagnostics.Process.Start("mailto: " & sRecipient & sAllParam)
+        BASIC_Open("mailto:" & sRecipient & sAllParam)
 
     End Sub
     Private Sub AddMailParam(ByRef sAllParam As String, ByVal sParam As String)

@@ -458,20 +458,81 @@ Passchk:
 
 #End Region
 
-#Region "Later"
+#Region "Documents and links"
+
+    ''' <summary>
+    ''' Hands a document or an address to the desktop. Where the runtime's shell-execute fails (it
+    ''' does under Mono), the desktop's opener xdg-open gets the target as its argument.
+    ''' </summary>
+    Public Sub BASIC_Open(ByVal sTarget As String)
+        Try
+            Process.Start(sTarget)
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start(New ProcessStartInfo("xdg-open") With {.UseShellExecute = False, .Arguments = """" & sTarget & """"})
+        End Try
+    End Sub
+
+    ''' <summary>The file docs\sName_ger or docs\sName_eng of the program, after the language.</summary>
+    Private Function BASIC_Document(ByVal sName As String) As String
+        Return IO.Path.Combine(Application.StartupPath, "docs", sName & "_" & sLanguage)
+    End Function
+
+    Public Sub BASIC_ShowHelpFile()
+        BASIC_Open(BASIC_Document("manual") & ".html")
+    End Sub
+
+    Public Sub BASIC_ShowLicenseText()
+        BASIC_Open(BASIC_Document("license") & ".txt")
+    End Sub
+
+    Public Sub BASIC_ShowOrderForm()
+        BASIC_Open(BASIC_Document("orderform") & ".html")
+    End Sub
+
+#End Region
+
+#Region "Order assistant"
+
+    ''' <summary>Reads the order assistant's entries from order.ini (value in column 1).</summary>
     Public Sub Order_Load()
+        ReDim sDB_Field(19999, 99)
+        DB_Load(sAppDataFolder & "\order.ini", vbTab)
+        sOA_KdNr = sDB_Field(0, 1) & ""
+        sOA_Country = sDB_Field(1, 1) & ""
+        sOA_Anrede = sDB_Field(2, 1) & ""
+        sOA_Company = sDB_Field(3, 1) & ""
+        sOA_Vorname = sDB_Field(4, 1) & ""
+        sOA_Name = sDB_Field(5, 1) & ""
+        sOA_Street = sDB_Field(6, 1) & ""
+        sOA_ZIP = sDB_Field(7, 1) & ""
+        sOA_City = sDB_Field(8, 1) & ""
+        sOA_Email = sDB_Field(9, 1) & ""
+        sOA_Register = sDB_Field(10, 1) & ""
     End Sub
+
+    ''' <summary>Keeps the order assistant's entries in order.ini for its next opening.</summary>
     Public Sub Order_Save()
+        ReDim sDB_Field(19999, 99)
+        Ini_Row(0, "customer", sOA_KdNr)
+        Ini_Row(1, "country", sOA_Country)
+        Ini_Row(2, "salutation", sOA_Anrede)
+        Ini_Row(3, "company", sOA_Company)
+        Ini_Row(4, "firstname", sOA_Vorname)
+        Ini_Row(5, "name", sOA_Name)
+        Ini_Row(6, "street", sOA_Street)
+        Ini_Row(7, "zip", sOA_ZIP)
+        Ini_Row(8, "city", sOA_City)
+        Ini_Row(9, "email", sOA_Email)
+        Ini_Row(10, "register", sOA_Register)
+        DB_Save(sAppDataFolder & "\order.ini", vbTab, 10, 1)
     End Sub
+
+#End Region
+
+#Region "Later"
     Public Sub UpdateCheck()
     End Sub
     Public Sub Cyl_Update(ByVal sFName As String)
-    End Sub
-    Public Sub BASIC_ShowHelpFile()
-    End Sub
-    Public Sub BASIC_ShowLicenseText()
-    End Sub
-    Public Sub BASIC_ShowOrderForm()
     End Sub
 #End Region
 

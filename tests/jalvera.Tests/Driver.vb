@@ -89,7 +89,8 @@ Public Module Driver
     End Property
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
-        For Each f As Form In Application.OpenForms
+        ' The newest window first: a message box that a dialog shows while it loads comes before it.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse()
             If f.Modal AndAlso f.Visible AndAlso Not Handled.Contains(f) Then
                 Dim answer As Action(Of Form) = Sub(w) w.DialogResult = DialogResult.Cancel
                 If Handlers.Count = 0 Then
