@@ -72,7 +72,7 @@ Public Class frm_basic_iupdate
         btn_OK.Visible = True
         btn_OK.Enabled = False
 
-        Call DB_iLoad("http://www.lormelin.de/products/jalvera/downloads/cyl.rdb", sAppDataFolder & "\PneumaCalc\cyl.rdb")
+        Call DB_iLoad(sUpdateServer & "downloads/cyl.rdb", sAppDataFolder & "\PneumaCalc\cyl.rdb")
     End Sub
 
     Private Sub btn_Cancel_Click(sender As System.Object, e As System.EventArgs) Handles btn_Cancel.Click

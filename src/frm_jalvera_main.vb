@@ -113,6 +113,13 @@ Partial Public Class frm_jalvera_main
             JALVERA_Load(Application.StartupPath & "\data\default.jalvera")
         End If
 
+        ' the automatic version check stays silent but for a newer catalogue
+        If bSetAutoUpdateCheck Then
+            bUpdateCheck_manuell = False
+            bUpdateCheck_ShowMessage = False
+            UpdateCheck()
+        End If
+
         bStart = False
     End Sub
 

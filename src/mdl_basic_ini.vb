@@ -9,6 +9,8 @@ Module mdl_basic_ini
     Public iDateDiff As Integer, lRuns As Long
     Public iDB_FileVersion As Integer
     Public bSetAutoUpdateCheck As Boolean, bUpdateCheck_manuell As Boolean, bUpdateCheck_ShowMessage As Boolean
+    ' The maker's web server with the version file and the catalogue (a setting in jalvera.ini).
+    Public sUpdateServer As String
 
     ' Licence check (frm_jalvera_register): a character of the product string at position y of
     ' sKey(1) is replaced by the character at y of sKey(2) rotated by the pass number.
@@ -55,7 +57,8 @@ Module mdl_basic_ini
         For i = 1 To 22
             Ini_Row(11 + i, "colwidth" & i.ToString, iMain_ColWidth(i).ToString)
         Next i
-        DB_Save(sFName, vbTab, 33, 1)
+        Ini_Row(34, "server", sUpdateServer)
+        DB_Save(sFName, vbTab, 34, 1)
     End Sub
 
     Private Sub Ini_Row(ByVal iRow As Integer, ByVal sName As String, ByVal sValue As String)
@@ -73,6 +76,7 @@ Module mdl_basic_ini
         iDec = 2
         bLoadLast = False
         bSetAutoUpdateCheck = False
+        sUpdateServer = "http://www.lormelin.de/products/jalvera/"
         iUnit_Q_Index = 1
         iUnit_C_Index = 1
         iUnit_P_IndexI = 3
@@ -105,6 +109,7 @@ Module mdl_basic_ini
         For i = 1 To 22
             If Val(sDB_Field(11 + i, 1)) > 0 Then iMain_ColWidth(i) = CInt(Val(sDB_Field(11 + i, 1)))
         Next i
+        If sDB_Field(34, 1) <> "" Then sUpdateServer = sDB_Field(34, 1)
     End Sub
 
 #End Region
@@ -529,11 +534,66 @@ Passchk:
 
 #End Region
 
-#Region "Later"
+#Region "Version check and catalogue update"
+
+    ''' <summary>
+    ''' Asks the maker's server (sUpdateServer, a setting in jalvera.ini) for its version file:
+    ''' newest program version, newest catalogue version and the order assistant's prices. With
+    ''' bUpdateCheck_ShowMessage it tells whether a newer program exists; a newer catalogue is offered
+    ''' for download (frm_basic_iupdate). A failed connection is told only when the check was asked
+    ''' for by hand (bUpdateCheck_manuell).
+    ''' </summary>
     Public Sub UpdateCheck()
+        Dim sFile As String = IO.Path.GetTempFileName()
+
+        Try
+            Using client As New Net.WebClient
+                client.DownloadFile(sUpdateServer & "downloads/version.txt", sFile)
+            End Using
+        Catch ex As Exception
+            If bUpdateCheck_manuell Then MsgBox(sLX_MSG(130, 2) & vbNewLine & sLX_MSG(130, 3), MsgBoxStyle.Exclamation, sLX_MSG(130, 1))
+            Exit Sub
+        End Try
+
+        ReDim sDB_Field(19999, 99)
+        DB_Load(sFile, vbTab)
+        IO.File.Delete(sFile)
+        sVC_Price = sDB_Field(2, 1) & ""
+        sVC_UPrice = sDB_Field(3, 1) & ""
+        sVC_NN = sDB_Field(4, 1) & ""
+        sVC_Post = sDB_Field(5, 1) & ""
+
+        If bUpdateCheck_ShowMessage Then
+            Dim vProgram As Version = GetType(mdl_basic_ini).Assembly.GetName().Version
+            If New Version(sDB_Field(0, 1)) > vProgram Then
+                MsgBox(sLX_MSG(131, 2) & sDB_Field(0, 1) & sLX_MSG(131, 3) & vbNewLine & sLX_MSG(131, 4), MsgBoxStyle.Information, sLX_MSG(131, 1))
+            Else
+                MsgBox(sLX_MSG(132, 2) & vProgram.ToString(3) & sLX_MSG(132, 3), MsgBoxStyle.Information, sLX_MSG(132, 1))
+            End If
+        End If
+
+        If Val(sDB_Field(1, 1)) > iDB_FileVersion Then frm_basic_iupdate.ShowDialog()
     End Sub
+
+    ''' <summary>
+    ''' Takes a cylinder catalogue from a file: a file that is a catalogue (its header row and a
+    ''' type row) replaces the user's cyl.rdb and is loaded; any other file is refused and the old
+    ''' catalogue stays.
+    ''' </summary>
     Public Sub Cyl_Update(ByVal sFName As String)
+        ReDim sDB_Field(19999, 99)
+        DB_Load(sFName, vbTab)
+        If sDB_Field(0, 0) <> "PneumaCalc cylinder database" Or sDB_Field(1, 0) <> "type" Then
+            MsgBox(sLX_MSG(133, 2) & vbNewLine & sLX_MSG(133, 3), MsgBoxStyle.Exclamation, sLX_MSG(133, 1))
+            Exit Sub
+        End If
+
+        IO.File.Copy(sFName, sAppDataFolder & "\PneumaCalc\cyl.rdb", True)
+        Cyl_Load(sAppDataFolder & "\PneumaCalc\cyl.rdb")
+        MsgBox(sLX_DB_Update(4) & iDB_FileVersion & sLX_DB_Update(5) & vbNewLine & vbNewLine & iCylType_Count & sLX_DB_Update(6), MsgBoxStyle.Information, sLX_General(24))
     End Sub
+
 #End Region
+
 
 End Module

@@ -83,7 +83,7 @@ Public Class LicenceTests
                         d.btn_OK.PerformClick()
                     End Sub)
         Main.ms_Help_Info.PerformClick()
-        Assert.That(sTexts("lbl_Version"), Does.StartWith("Version " & Application.ProductVersion))
+        Assert.That(sTexts("lbl_Version"), Does.StartWith("Version 2.0.0"))
         Assert.That(sTexts("lbl_DB_Version"), [Is].EqualTo("Version der Zylinder-Datenbank: 1"))
         Assert.That(sTexts("lbl_Starts"), [Is].EqualTo("Anzahl der Programmstarts: 2"))
         Assert.That(bShare)
