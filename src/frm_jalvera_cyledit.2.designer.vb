@@ -410,7 +410,8 @@ Partial Class frm_jalvera_cyledit
         Me.DataGridView_Results.Name = "DataGridView_Results"
         Me.DataGridView_Results.ReadOnly = True
         Me.DataGridView_Results.RowHeadersVisible = False
-        Me.DataGridView_Results.RowTemplate.Height = 17
+        ' 18 rather than 17: Mono draws no cell text in a 17-pixel row with the 8.25 pt font
+        Me.DataGridView_Results.RowTemplate.Height = 18
         Me.DataGridView_Results.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView_Results.ShowCellErrors = False
         Me.DataGridView_Results.ShowCellToolTips = False

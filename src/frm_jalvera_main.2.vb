@@ -161,7 +161,8 @@ Partial Public Class frm_jalvera_main
         Me.DataGridView_JALVERA.Name = "DataGridView_JALVERA"
         Me.DataGridView_JALVERA.ReadOnly = True
         Me.DataGridView_JALVERA.RowHeadersVisible = False
-        Me.DataGridView_JALVERA.RowTemplate.Height = 17
+        ' 18 rather than 17: Mono draws no cell text in a 17-pixel row with the 8.25 pt font
+        Me.DataGridView_JALVERA.RowTemplate.Height = 18
         Me.DataGridView_JALVERA.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView_JALVERA.ShowCellErrors = False
         Me.DataGridView_JALVERA.ShowCellToolTips = False
