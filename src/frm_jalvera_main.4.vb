@@ -339,6 +339,7 @@ Partial Public Class frm_jalvera_main
             ' Setting ColumnCount to 0 drops every column so they can be rebuilt with the current
             ' unit headers.
             .RowCount = 1
+            ' Mono fails on the current cell while the columns are removed, so there is none.
             .CurrentCell = Nothing
             .ColumnCount = 0
             .Refresh()
