@@ -251,8 +251,9 @@ Partial Public Class frm_jalvera_main
     Private Function Print_TableLine(ByVal g As Graphics, ByVal f As Font, ByVal r As Rectangle, ByVal y As Single, ByVal sTexts As IEnumerable(Of String)) As Single
         Dim x As Single = r.Left
         Dim j As Integer = 0
+        Dim iSum As Integer = PrintColumnWidths.Sum()
         For Each s As String In sTexts
-            Dim w As Single = r.Width * PrintColumnWidths(j) / PrintColumnWidths.Sum()
+            Dim w As Single = r.Width * PrintColumnWidths(j) / iSum
             ' A text that is wider than its column is cut (a layout rectangle clips the rest of
             ' the page away in Mono's printing).
             Do While s.Length > 1 AndAlso g.MeasureString(s, f).Width > w - 2
