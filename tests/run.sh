@@ -5,5 +5,5 @@ set -eo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/jalvera.Tests/jalvera.Tests.vbproj -nologo -v q
 bin=tests/jalvera.Tests/bin
-export MONO_IOMAP=all XDG_CONFIG_HOME="$(mktemp -d)" PATH="$PWD/stubs:$PATH"
+export MONO_IOMAP=all MONO_VISUAL_STYLES=gtkplus XDG_CONFIG_HOME="$(mktemp -d)" PATH="$PWD/stubs:$PATH"
 xvfb-run -a mono "$bin/nunit3-console.exe" "$bin/jalvera.Tests.dll" --inprocess --noresult --noheader "$@"

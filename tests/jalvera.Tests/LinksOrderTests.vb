@@ -11,7 +11,10 @@ Public Class LinksOrderTests
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", sLog)
     End Sub
 
-    ''' <summary>Waits for the opener to log its iCount-th target and returns them.</summary>
+    ''' <summary>
+    ''' Waits for the opener to log its iCount-th target and returns them. Each target is opened by a
+    ''' process of its own, so the lines come in any order.
+    ''' </summary>
     Private Function Opened(ByVal iCount As Integer) As String()
         WaitFor(Function() File.Exists(sLog) AndAlso File.ReadAllLines(sLog).Length >= iCount)
         Return If(File.Exists(sLog), File.ReadAllLines(sLog), {})
@@ -31,7 +34,7 @@ Public Class LinksOrderTests
         f.ms_Help_License.PerformClick()
 
         Dim sDocs As String = Path.Combine(Application.StartupPath, "docs")
-        Assert.That(Opened(4), [Is].EqualTo({sDocs & "/manual_ger.html", sDocs & "/license_ger.txt", sDocs & "/manual_eng.html", sDocs & "/license_eng.txt"}))
+        Assert.That(Opened(4), [Is].EquivalentTo({sDocs & "/manual_ger.html", sDocs & "/license_ger.txt", sDocs & "/manual_eng.html", sDocs & "/license_eng.txt"}))
         Assert.That(File.ReadAllText(sDocs & "/manual_eng.html"), Does.Contain("Air consumption").IgnoreCase)
     End Sub
 
@@ -48,7 +51,7 @@ Public Class LinksOrderTests
                         d.btn_OK.PerformClick()
                     End Sub)
         f.ms_Help_Info.PerformClick()
-        Assert.That(Opened(3), [Is].EqualTo({"http://www.vendor-homepage.example", "mailto:info@vendor.example", "http://www.vendor.example"}))
+        Assert.That(Opened(3), [Is].EquivalentTo({"http://www.vendor-homepage.example", "mailto:info@vendor.example", "http://www.vendor.example"}))
     End Sub
 
     ''' <summary>Fills the order assistant's address.</summary>
@@ -81,14 +84,14 @@ Public Class LinksOrderTests
         f.ts_OrderForm.PerformClick()
 
         Dim sOpened() As String = Opened(3)
-        Dim sMail As String = Uri.UnescapeDataString(sOpened(0))
+        Dim sMail As String = Uri.UnescapeDataString(If(sOpened.FirstOrDefault(Function(s) s.StartsWith("mailto:")), ""))
         Assert.That(sMail, Does.StartWith("mailto:order@vendor.example?subject=Bestellung&body=PneumaCalc - Bestellassistent"))
         Assert.That(sMail, Does.Contain("Anzahl: 2 Lizenz(en) PneumaCalc 2.0 zu je EUR 19.90" & vbCrLf & "Anzahl: 1 Update(s) von PneumaCalc 1.x zu je EUR 9.90"))
         Assert.That(sMail, Does.Contain("Gesamtpreis:" & vbCrLf & "EUR " & (49.7D).ToString("0.00")))
         Assert.That(sMail, Does.Contain("Die Lieferung erfolgt gegen Vorkasse durch Überweisung."))
         Assert.That(sMail, Does.Contain("Herr Erika Mustermann" & vbCrLf & "Musterstraße 1" & vbCrLf & "12345 Musterstadt" & vbCrLf & "Deutschland"))
-        Assert.That(sOpened(1), [Is].EqualTo("http://www.vendor.example/info/pricelist_ger.html"))
-        Assert.That(sOpened(2), Does.EndWith("/docs/orderform_ger.html"))
+        Assert.That(sOpened, Has.Member("http://www.vendor.example/info/pricelist_ger.html"))
+        Assert.That(sOpened, Has.Some.EndWith("/docs/orderform_ger.html"))
 
         Dim sName As String = "", sKdName As String = ""
         AnswerMessage()
