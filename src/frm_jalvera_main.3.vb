@@ -352,10 +352,9 @@ MySkip:
     Private Sub JALVERA_Print()
         If bExpired Then Exit Sub
         iResultsPerPage = 38
-        ' Int rounds the quotient down, so the page count is one page plus one more for every full
-        ' 38 rows. For example, 80 cylinders give 1 + Int(2.1) = 3 pages, and an empty project
-        ' still gives 1 page.
-        iSeitenAnz = 1 + Int(iDB_Count / iResultsPerPage)
+        ' One page for every 38 rows begun. For example, 80 cylinders give 3 pages, 38 give 1,
+        ' and an empty project still gives 1 page.
+        iSeitenAnz = 1 + Int((Math.Max(iDB_Count, 1) - 1) / iResultsPerPage)
         ' The page and row counters are reset before every job, so each print starts at page 1
         ' with no rows counted yet.
         iSeite = 1
@@ -371,6 +370,9 @@ MySkip:
 
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 .Document = PrintDocument1
+                ' Mono's print dialog and preview leave their own print controller on the
+                ' document, so each job starts from the standard one.
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             End If
         End With
@@ -378,13 +380,14 @@ MySkip:
 
     Private Sub JALVERA_PrintPreview()
         iResultsPerPage = 38
-        iSeitenAnz = 1 + Int(iDB_Count / iResultsPerPage)
+        iSeitenAnz = 1 + Int((Math.Max(iDB_Count, 1) - 1) / iResultsPerPage)
         iSeite = 1
         iPrintResultCounter = 0
 
         With PrintPreviewDialog1
             .AutoSizeMode = Windows.Forms.AutoSizeMode.GrowOnly
             .Document = PrintDocument1
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
             End If
         End With

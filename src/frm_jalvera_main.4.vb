@@ -140,8 +140,9 @@ Partial Public Class frm_jalvera_main
         frm_basic_projectdescription.ShowDialog()
 
         sTmp = Today.Date
-        ' Dots in the culture date string are replaced so the date can be part of the file name.
-        sTmp = Replace(sTmp, ".", "_")
+        ' Dots and slashes in the culture date string are replaced so the date can be part of the
+        ' file name.
+        sTmp = Replace(Replace(sTmp, ".", "_"), "/", "_")
 
         'set the default file name to the project name plus the current date
         If Trim(sPDescr(0)) <> "" Then
@@ -575,8 +576,8 @@ Partial Public Class frm_jalvera_main
         ' Copy (2) and edit (3) need an existing record; add (1) also works on an empty project.
         If iDB_Count < 1 And iCylEditMode > 1 Then Exit Sub
 
-        ' The edit dialog may change the flow unit. The old index is restored if nothing was
-        ' changed.
+        ' The edit dialog may change the flow unit. The old index and the unit combo are restored
+        ' if nothing was changed.
         iTempUnitIdx = iUnit_Q_Index
 
         frm_jalvera_cyledit.ShowDialog()
@@ -591,6 +592,8 @@ Partial Public Class frm_jalvera_main
             End If
             'align grid
             DataGridView_JALVERA.FirstDisplayedScrollingRowIndex = iDB_Index - 1
+            ' Mono keeps an earlier selected row beside the new one, so the selection is cleared.
+            DataGridView_JALVERA.ClearSelection()
             DataGridView_JALVERA.Rows(iDB_Index - 1).Selected = True
             bProjectChanged = True
             TB_Manager()
@@ -598,6 +601,7 @@ Partial Public Class frm_jalvera_main
 
         Else
             iUnit_Q_Index = iTempUnitIdx
+            ComboBox_Unit_Q.SelectedIndex = iUnit_Q_Index - 1
         End If
 
     End Sub

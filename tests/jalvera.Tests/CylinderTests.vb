@@ -131,14 +131,26 @@ Public Class CylinderTests
         Assert.That(sJALVERA(2, 2), [Is].EqualTo("5"))
         Assert.That(Val(sJALVERA(2, 21)), [Is].EqualTo(5 * 25289820.9).Within(10), "the record is recalculated")
 
-        ' Mono's grid keeps row 1 selected beside the edited row, so the row is marked again, as a user would
-        f.DataGridView_JALVERA.CurrentCell = f.DataGridView_JALVERA.Rows(1).Cells(1)
+        ' the edited record stays the current one
         InDialog(f.ms_RecCopy, Sub(d) d.btn_Accept.PerformClick())
         Assert.That(iDB_Count, [Is].EqualTo(4))
         Assert.That(sJALVERA(4, 2), [Is].EqualTo("5"))
         Assert.That(sJALVERA(4, 0), [Is].EqualTo("4"))
 
+        ' the added record is the only selected row and the one that edit opens
+        InDialog(f.ts_RecAdd, Sub(d)
+                                  Inputs(d, "1", "6", "100", "10", "Muster - DZN", 0)
+                                  d.btn_Accept.PerformClick()
+                              End Sub)
+        Assert.That(f.DataGridView_JALVERA.SelectedRows.Count, [Is].EqualTo(1))
         Dim sPos As String = ""
+        OnNextModal(Sub(d)
+                        sPos = CType(d, frm_jalvera_cyledit).TextBox_Input_Pos.Text
+                        CType(d, frm_jalvera_cyledit).btn_Exit.PerformClick()
+                    End Sub)
+        f.ts_RecEdit.PerformClick()
+        Assert.That(sPos, [Is].EqualTo("05"))
+
         OnNextModal(Sub(d)
                         sPos = CType(d, frm_jalvera_cyledit).TextBox_Input_Pos.Text
                         CType(d, frm_jalvera_cyledit).btn_Exit.PerformClick()
@@ -150,10 +162,10 @@ Public Class CylinderTests
 
         f.DataGridView_JALVERA.CurrentCell = f.DataGridView_JALVERA.Rows(1).Cells(1)
         f.ts_RecDel.PerformClick()
-        Assert.That(iDB_Count, [Is].EqualTo(3))
-        Assert.That({sJALVERA(1, 1), sJALVERA(2, 1), sJALVERA(3, 1)}, [Is].EqualTo({"10", "30", "20"}))
-        Assert.That({sJALVERA(1, 0), sJALVERA(2, 0), sJALVERA(3, 0)}, [Is].EqualTo({"1", "2", "3"}))
-        Assert.That(f.DataGridView_JALVERA.Rows.Count, [Is].EqualTo(3))
+        Assert.That(iDB_Count, [Is].EqualTo(4))
+        Assert.That({sJALVERA(1, 1), sJALVERA(2, 1), sJALVERA(3, 1), sJALVERA(4, 1)}, [Is].EqualTo({"10", "30", "20", "05"}))
+        Assert.That({sJALVERA(1, 0), sJALVERA(2, 0), sJALVERA(3, 0), sJALVERA(4, 0)}, [Is].EqualTo({"1", "2", "3", "4"}))
+        Assert.That(f.DataGridView_JALVERA.Rows.Count, [Is].EqualTo(4))
     End Sub
 
     <Test>
@@ -267,6 +279,16 @@ Public Class CylinderTests
         Assert.That(f.ULabel_Q.Text, [Is].EqualTo("l/h"))
         Assert.That(Val(f.Label_JALVERA_Qges.Text), [Is].EqualTo(dPerMin).Within(0.005), "1 cycle a minute is 60 l/h")
         Assert.That(f.DataGridView_JALVERA.Rows(0).Cells("C17").Value, [Is].EqualTo("1/h"))
+
+        ' Abbrechen after a unit change: the main window's unit, label and values agree again
+        InDialog(f.ts_RecEdit, Sub(d)
+                                   d.ComboBox_Unit_Q.SelectedIndex = 0
+                                   d.btn_Exit.PerformClick()
+                               End Sub)
+        f.ts_DecPlus.PerformClick()
+        Assert.That(f.ComboBox_Unit_Q.SelectedIndex, [Is].EqualTo(1))
+        Assert.That(f.ULabel_Q.Text, [Is].EqualTo("l/h"))
+        Assert.That(Val(f.Label_JALVERA_Qges.Text), [Is].EqualTo(dPerMin).Within(0.005))
     End Sub
 
 End Class

@@ -10,10 +10,14 @@ Public Class PrintTests
         Return WriteProject("print" & iRecords & ".jalvera", records)
     End Function
 
-    ''' <summary>Opens the print preview and returns HasMorePages of each page it drew.</summary>
     Private Shared Function PreviewPages(ByVal iRecords As Integer) As List(Of Boolean)
         Dim f = StartProgram()
         f.JALVERA_Load(Project(iRecords))
+        Return Preview(f)
+    End Function
+
+    ''' <summary>Opens the print preview and returns HasMorePages of each page it drew.</summary>
+    Private Shared Function Preview(ByVal f As frm_jalvera_main) As List(Of Boolean)
         Dim more As New List(Of Boolean)
         AddHandler f.PrintDocument1.PrintPage, Sub(o, e) more.Add(e.HasMorePages)
         OnNextModal(Sub(d)
@@ -33,10 +37,14 @@ Public Class PrintTests
         Assert.That(iSeitenAnz, [Is].EqualTo(2))
     End Sub
 
-    ''' <summary>Prints with the toolbar button to the PDF printer and returns the text of each page.</summary>
-    Private Shared Function PrintedPages(ByVal iRecords As Integer) As String()
+    ''' <summary>
+    ''' Prints with the toolbar button to the PDF printer and returns the text of each page; with
+    ''' bPreviewFirst the print preview is opened and closed before.
+    ''' </summary>
+    Private Shared Function PrintedPages(ByVal iRecords As Integer, Optional ByVal bPreviewFirst As Boolean = False) As String()
         Dim f = StartProgram()
         f.JALVERA_Load(Project(iRecords))
+        If bPreviewFirst Then Preview(f)
         Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim tStart As Date = Now.AddSeconds(-1)
         OnNextModal(Sub(d) d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
@@ -77,11 +85,15 @@ Public Class PrintTests
     End Sub
 
     <Test>
-    Public Sub Print_OfAnEmptyProjectIsOnePageWithTheDescription()
-        Dim sPages() As String = PrintedPages(0)
+    Public Sub Print_OfAnEmptyProjectAfterThePreviewAndOf38RecordsIsOnePage()
+        Dim sPages() As String = PrintedPages(0, True)
         Assert.That(sPages.Length, [Is].EqualTo(1))
         Assert.That(sPages(0), Does.Contain("Projektname:").And.Contain("Seite 1 von 1"))
         Assert.That(Rows(sPages(0)), [Is].Empty)
+
+        sPages = PrintedPages(38)
+        Assert.That(sPages.Length, [Is].EqualTo(1))
+        Assert.That(sPages(0), Does.Contain("Seite 1 von 1"))
     End Sub
 
 End Class

@@ -15,20 +15,25 @@ Public Class ProjectFileTests
     <Test>
     Public Sub NewProject_AsksTheDescriptionAndSavesUnderNameAndDate()
         Dim f = StartProgram()
-        Dim sFile As String = TempFile("neu.jalvera")
         OnNextModal(Sub(d)
                         FindControl(Of TextBox)(d, "txt_PDescr0").Text = "Anlage"
                         FindControl(Of TextBox)(d, "txt_PDescr5").Text = "Zeile 1" & vbCrLf & "Zeile 2"
                         FindControl(Of Button)(d, "btn_Apply").PerformClick()
                     End Sub)
-        AnswerFileDialog(sFile)
+        ' the proposed name is accepted as it is
+        Dim sFile As String = ""
+        OnNextModal(Sub(d)
+                        sFile = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text)
+                        File.Delete(sFile)
+                        d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                    End Sub)
         f.ms_NewProject.PerformClick()
 
-        Assert.That(Suggested(0), [Is].EqualTo("Anlage_" & Replace(CStr(Today.Date), ".", "_") & ".jalvera"))
+        Assert.That(Path.GetFileName(sFile), Does.Match("^Anlage_\d\d_\d\d_\d{4}\.jalvera$"), "a plain file name with the date")
         Dim sText As String = File.ReadAllText(sFile)
         Assert.That(sText, Does.StartWith("jalvera project file" & vbTab & "V2"))
         Assert.That(sText, Does.Contain("pd_1:" & vbTab & "Anlage"))
-        Assert.That(f.Text, [Is].EqualTo("PneumaCalc - neu.jalvera"))
+        Assert.That(f.Text, [Is].EqualTo("PneumaCalc - " & Path.GetFileName(sFile)))
         Assert.That(sRecent4(0), [Is].EqualTo(sFile))
 
         f.JALVERA_Load(sFile)
