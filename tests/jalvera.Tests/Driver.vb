@@ -38,6 +38,12 @@ Public Module Driver
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
             f.Dispose()
         Next
+        ' The closed windows are let go and finalized before the next start: libgdiplus crashes
+        ' now and then (a double free in GdipDeleteFont) when the finalizer thread deletes fonts
+        ' while the UI thread makes new ones.
+        Global.jalvera.My.MyProject.Forms.frm_jalvera_main = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Handlers.Clear()
         Messages.Clear()
         Ticker.Start()
