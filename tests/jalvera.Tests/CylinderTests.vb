@@ -144,17 +144,15 @@ Public Class CylinderTests
                               End Sub)
         Assert.That(f.DataGridView_JALVERA.SelectedRows.Count, [Is].EqualTo(1))
         Dim sPos As String = ""
-        OnNextModal(Sub(d)
-                        sPos = CType(d, frm_jalvera_cyledit).TextBox_Input_Pos.Text
-                        CType(d, frm_jalvera_cyledit).btn_Exit.PerformClick()
-                    End Sub)
+        Dim readPos As Action(Of Form) = Sub(d)
+                                             sPos = CType(d, frm_jalvera_cyledit).TextBox_Input_Pos.Text
+                                             CType(d, frm_jalvera_cyledit).btn_Exit.PerformClick()
+                                         End Sub
+        OnNextModal(readPos)
         f.ts_RecEdit.PerformClick()
         Assert.That(sPos, [Is].EqualTo("05"))
 
-        OnNextModal(Sub(d)
-                        sPos = CType(d, frm_jalvera_cyledit).TextBox_Input_Pos.Text
-                        CType(d, frm_jalvera_cyledit).btn_Exit.PerformClick()
-                    End Sub)
+        OnNextModal(readPos)
         f.DataGridView_JALVERA.CurrentCell = f.DataGridView_JALVERA.Rows(0).Cells(1)
         f.GetType().GetMethod("DataGridView_JALVERA_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(f, {f.DataGridView_JALVERA, New DataGridViewCellEventArgs(1, 0)})

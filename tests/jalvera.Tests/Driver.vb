@@ -46,6 +46,7 @@ Public Module Driver
         GC.WaitForPendingFinalizers()
         Handlers.Clear()
         Messages.Clear()
+        Suggested.Clear()
         Ticker.Start()
         If bFresh AndAlso Directory.Exists(UserData) Then Directory.Delete(UserData, True)
         ' the intro at the start closes on a click
@@ -70,14 +71,18 @@ Public Module Driver
                     End Sub)
     End Sub
 
+    ''' <summary>The file names that the answered file dialogs suggested.</summary>
+    Public ReadOnly Suggested As New List(Of String)
+
     ''' <summary>
-    ''' Queues the answer to the next file dialog: types the file name and presses Save or Open,
-    ''' or presses Cancel when the name is Nothing.
+    ''' Queues the answer to the next file dialog: types the file name (keeps the suggested one when
+    ''' it is empty) and presses Save or Open, or presses Cancel when the name is Nothing.
     ''' </summary>
     Public Sub AnswerFileDialog(ByVal sFile As String)
         OnNextModal(Sub(d)
                         Dim cbo As ComboBox = d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                        cbo.Text = sFile
+                        Suggested.Add(cbo.Text)
+                        If sFile <> "" Then cbo.Text = sFile
                         d.Controls.OfType(Of Button)().First(Function(b) If(sFile Is Nothing, b.Text = "Cancel", b.Text = "Save" OrElse b.Text = "Open")).PerformClick()
                     End Sub)
     End Sub

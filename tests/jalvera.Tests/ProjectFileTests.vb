@@ -20,16 +20,16 @@ Public Class ProjectFileTests
                         FindControl(Of TextBox)(d, "txt_PDescr5").Text = "Zeile 1" & vbCrLf & "Zeile 2"
                         FindControl(Of Button)(d, "btn_Apply").PerformClick()
                     End Sub)
-        ' the proposed name is accepted as it is
-        Dim sFile As String = ""
-        OnNextModal(Sub(d)
-                        sFile = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text)
-                        File.Delete(sFile)
-                        d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-                    End Sub)
+        ' the suggested name is accepted as it is, in the folder where the dialog starts
+        Dim sHome As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+        For Each s As String In Directory.GetFiles(sHome, "Anlage_*.jalvera")
+            File.Delete(s)
+        Next
+        AnswerFileDialog("")
         f.ms_NewProject.PerformClick()
 
-        Assert.That(Path.GetFileName(sFile), Does.Match("^Anlage_\d\d_\d\d_\d{4}\.jalvera$"), "a plain file name with the date")
+        Assert.That(Suggested(0), Does.Match("^Anlage_\d\d_\d\d_\d{4}\.jalvera$"), "a plain file name with the date")
+        Dim sFile As String = Path.Combine(sHome, Suggested(0))
         Dim sText As String = File.ReadAllText(sFile)
         Assert.That(sText, Does.StartWith("jalvera project file" & vbTab & "V2"))
         Assert.That(sText, Does.Contain("pd_1:" & vbTab & "Anlage"))
