@@ -639,6 +639,7 @@ Partial Public Class frm_jalvera_main
         End If
 
         If iDB_Count > 0 Then
+            DataGridView_JALVERA.ClearSelection()
             DataGridView_JALVERA.Rows(iDB_Index - 1).Selected = True
         End If
 

@@ -164,6 +164,14 @@ Public Class CylinderTests
         Assert.That({sJALVERA(1, 1), sJALVERA(2, 1), sJALVERA(3, 1), sJALVERA(4, 1)}, [Is].EqualTo({"10", "30", "20", "05"}))
         Assert.That({sJALVERA(1, 0), sJALVERA(2, 0), sJALVERA(3, 0), sJALVERA(4, 0)}, [Is].EqualTo({"1", "2", "3", "4"}))
         Assert.That(f.DataGridView_JALVERA.Rows.Count, [Is].EqualTo(4))
+
+        ' after deleting record 3, record 2 is the only selected row and the next delete removes it
+        f.DataGridView_JALVERA.CurrentCell = f.DataGridView_JALVERA.Rows(2).Cells(1)
+        f.ts_RecDel.PerformClick()
+        Assert.That(iDB_Index, [Is].EqualTo(2))
+        Assert.That(f.DataGridView_JALVERA.SelectedRows.Count, [Is].EqualTo(1))
+        f.ts_RecDel.PerformClick()
+        Assert.That({sJALVERA(1, 1), sJALVERA(2, 1)}, [Is].EqualTo({"10", "05"}))
     End Sub
 
     <Test>
