@@ -39,6 +39,15 @@ Public Class frm_basic_iupdate
 
         ProgressBar1.Visible = False
 
+        ' The download goes to a file of its own: a failed one is told and leaves the catalogue as
+        ' it was.
+        If e.Error IsNot Nothing Then
+            MsgBox("PneumaCalc Error" & vbNewLine & e.Error.Message, MsgBoxStyle.Exclamation, Nothing)
+            btn_OK.Enabled = True
+            Exit Sub
+        End If
+        IO.File.Copy(sAppDataFolder & "\PneumaCalc\cyl.rdb.part", sAppDataFolder & "\PneumaCalc\cyl.rdb", True)
+        IO.File.Delete(sAppDataFolder & "\PneumaCalc\cyl.rdb.part")
         mdl_basic_ini.Cyl_Load(sAppDataFolder & "\PneumaCalc\cyl.rdb")
 
         Dim sTemp As String = sLX_DB_Update(4) & iDB_FileVersion & sLX_DB_Update(5) & vbNewLine & vbNewLine & iCylType_Count & sLX_DB_Update(6)
@@ -72,7 +81,7 @@ Public Class frm_basic_iupdate
         btn_OK.Visible = True
         btn_OK.Enabled = False
 
-        Call DB_iLoad(sUpdateServer & "downloads/cyl.rdb", sAppDataFolder & "\PneumaCalc\cyl.rdb")
+        Call DB_iLoad(sUpdateServer & "downloads/cyl.rdb", sAppDataFolder & "\PneumaCalc\cyl.rdb.part")
     End Sub
 
     Private Sub btn_Cancel_Click(sender As System.Object, e As System.EventArgs) Handles btn_Cancel.Click

@@ -1,4 +1,4 @@
-Partial Public Class frm_jalvera_main
+﻿Partial Public Class frm_jalvera_main
     Inherits System.Windows.Forms.Form
 
 #Region "Form Menu"
@@ -296,15 +296,16 @@ MySkip:
         Dim i As Integer
         MyCopyString = sLX_PrintProject(1) & vbNewLine & vbNewLine
         MyCopyString = MyCopyString & sLX_PDescr(1) & vbNewLine
+        Dim sDescr As String
         For i = 0 To 5
-            ' The "-" is written back into sPDescr, so empty description fields keep it after
-            ' copying.
-            If sPDescr(i) = "" Then sPDescr(i) = "-"
+            ' The report shows "-" for an empty description field; sPDescr itself stays as it is.
+            sDescr = sPDescr(i)
+            If sDescr = "" Then sDescr = "-"
             ' Line feeds are removed from the last description field so it stays on one
             ' tab-separated line.
-            If i = 5 Then sPDescr(i) = Replace(sPDescr(i), vbLf, "")
+            If i = 5 Then sDescr = Replace(sDescr, vbLf, "")
             ' Label i + 2 belongs to field i. Label 1 is the section heading above the fields.
-            MyCopyString = MyCopyString & sLX_PDescr(i + 2) & vbTab & Trim(sPDescr(i)) & vbNewLine
+            MyCopyString = MyCopyString & sLX_PDescr(i + 2) & vbTab & Trim(sDescr) & vbNewLine
         Next
         MyCopyString = MyCopyString & vbNewLine
         MyCopyString = MyCopyString & sLX_PrintProject(7) & vbNewLine
@@ -367,9 +368,11 @@ MySkip:
             .AllowPrintToFile = False
             .AllowSelection = False
             .AllowCurrentPage = False
+            ' The document is attached before the dialog opens, so the printer and settings that
+            ' the user picks there are the document's.
+            .Document = PrintDocument1
 
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                .Document = PrintDocument1
                 ' Mono's print dialog and preview leave their own print controller on the
                 ' document, so each job starts from the standard one.
                 PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController

@@ -251,7 +251,11 @@ Partial Public Class frm_jalvera_main
         Next i
 
         ' iDB_Count + 7 is the last record row and 22 the last field index of the layout.
-        DB_Save(sJALVERA_FName, vbTab, iDB_Count + 7, 22)
+        ' A file that can't be written is told, and the project stays unsaved.
+        If Not DB_Save(sJALVERA_FName, vbTab, iDB_Count + 7, 22) Then
+            MsgBox(sLX_MSG(110, 2) & sJALVERA_FName & sLX_MSG(110, 3), vbCritical, sLX_MSG(110, 1))
+            Exit Sub
+        End If
 
         If sJALVERA_FName <> Application.StartupPath + "\data\default.jalvera" Then
 

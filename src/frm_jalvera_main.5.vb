@@ -206,6 +206,8 @@ Partial Public Class frm_jalvera_main
         '          Dann färbt es den Hintergrund in der aktuellen Systemfarbe
         '          für die Markierungen ein.
 
+        ' Index is -1 when there is no item to draw; reading Items(-1) would throw.
+        If e.Index < 0 Then Exit Sub
         'Determine the text to be displayed
         Dim DisplayText As String = _
             ComboBox_Unit_Q.Items(e.Index)
@@ -224,13 +226,16 @@ Partial Public Class frm_jalvera_main
                 Color.FromArgb(224, 224, 224), Color.WhiteSmoke)
 
             ' Füllt den Hintergrund mit der Farbe
-            e.Graphics.FillRectangle(New SolidBrush(BackColor), e.Bounds)
+            Using br As New SolidBrush(BackColor)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
 
         End If
 
         ' Anschließend kann der Text wie normal gezeichnet werden
-        e.Graphics.DrawString(DisplayText, e.Font, _
-            New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using br As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(DisplayText, e.Font, br, e.Bounds.X, e.Bounds.Y)
+        End Using
 
     End Sub  'ComboBox_Unit_Q_DrawItem
 

@@ -43,7 +43,7 @@ Partial Public Class frm_jalvera_orderform
             ' Selecting "Deutschland" raises SelectedIndexChanged, which enables the
             ' cash-on-delivery option.
             ComboBox_Country.SelectedItem = "Deutschland"
-            ComboBox_Anrede.SelectedItem = "Herr"
+            ComboBox_Anrede.SelectedItem = IIf(sLanguage = "ger", "Herr", "Mr.")
 
 
             txt_Company.Text = ""           ' Firma
@@ -266,7 +266,8 @@ Partial Public Class frm_jalvera_orderform
             GoTo LBL_EXIT
         End If
 
-        If sOA_Email.IndexOf("@") > 0 And sOA_Email.IndexOf(".") > 2 Then
+        ' A name before the "@" and a dot in the domain after it, as in "a@b.c".
+        If sOA_Email.IndexOf("@") > 0 And sOA_Email.LastIndexOf(".") > sOA_Email.IndexOf("@") + 1 Then
             ' OK;
         Else
             txt_Email.Focus()
@@ -288,6 +289,8 @@ Partial Public Class frm_jalvera_orderform
         If RadioButton1.Checked = True Then iOA_Payment = 1
         If RadioButton2.Checked = True Then iOA_Payment = 2
         If RadioButton3.Checked = True Then iOA_Payment = 3
+        ' Cash on delivery adds its fee to the total that the mail states.
+        If iOA_Payment = 2 Then dOA_GP = dOA_GP + dOA_NN
 
 
         ' InfoMail
@@ -341,8 +344,6 @@ Partial Public Class frm_jalvera_orderform
                 sTmp = Replace(sTmp, "#2", sVC_Post, , , vbBinaryCompare)
 
                 sMsg = sMsg & sTmp & vbNewLine
-
-                dOA_GP = dOA_GP + dOA_NN
 
             Case 3    '' auf Rechnung:
 

@@ -89,14 +89,15 @@ Module mdl_basic_io
 
     ''' <summary>
     ''' The parameters shadow the module counters of the same names. Both are upper indexes: rows
-    ''' 0..Zeilen and columns 0..Spalten are written.
+    ''' 0..Zeilen and columns 0..Spalten are written. Returns False when the file could not be
+    ''' written.
     ''' </summary>
-    Public Sub DB_Save(ByVal sFName As String, ByVal sTrenn As String, ByVal iDB_Field_ZeilenCount As Integer, _
-                        ByVal iDB_Field_SpaltenCount As Integer)
+    Public Function DB_Save(ByVal sFName As String, ByVal sTrenn As String, ByVal iDB_Field_ZeilenCount As Integer, _
+                        ByVal iDB_Field_SpaltenCount As Integer) As Boolean
 
         Dim sw As IO.StreamWriter = Nothing
-        ' Any write error is swallowed, which can leave the file partly written; Finally still
-        ' closes the writer.
+        ' A write error ends the save with False, which can leave the file partly written; Finally
+        ' still closes the writer.
         Try
             Dim s_Saz As String
             Dim i As Integer, j As Integer
@@ -119,13 +120,15 @@ Module mdl_basic_io
             Next
 
         Catch ex As Exception
+            Return False
         Finally
             If Not IsNothing(sw) Then
                 sw.Close()
             End If
         End Try
+        Return True
 
-    End Sub
+    End Function
 
     Public Function FileExists(ByVal sFile As String) As Boolean
         Return System.IO.File.Exists(sFile)

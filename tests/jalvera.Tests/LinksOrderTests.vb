@@ -75,7 +75,7 @@ Public Class LinksOrderTests
                         Dim d = CType(w, frm_jalvera_orderform)
                         d.txt_Anz.Text = "2"
                         d.txt_UAnz.Text = "1"
-                        Address(d, "Mustermann", "erika@muster.example")
+                        Address(d, "Mustermann", "e.mustermann@muster.example")
                         d.btn_Mail.PerformClick()
                         d.btn_PriceList.PerformClick()
                         d.btn_OrderForm.PerformClick()

@@ -39,15 +39,19 @@ Public Class PrintTests
 
     ''' <summary>
     ''' Prints with the toolbar button to the PDF printer and returns the text of each page; with
-    ''' bPreviewFirst the print preview is opened and closed before.
+    ''' bPreviewFirst the print preview is opened and closed before; iCopies is set in the print
+    ''' dialog.
     ''' </summary>
-    Private Shared Function PrintedPages(ByVal iRecords As Integer, Optional ByVal bPreviewFirst As Boolean = False) As String()
+    Private Shared Function PrintedPages(ByVal iRecords As Integer, Optional ByVal bPreviewFirst As Boolean = False, Optional ByVal iCopies As Integer = 1) As String()
         Dim f = StartProgram()
         f.JALVERA_Load(Project(iRecords))
         If bPreviewFirst Then Preview(f)
         Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim tStart As Date = Now.AddSeconds(-1)
-        OnNextModal(Sub(d) d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
+        OnNextModal(Sub(d)
+                        d.Controls.OfType(Of GroupBox)().SelectMany(Function(g) g.Controls.OfType(Of NumericUpDown)()).First().Value = iCopies
+                        d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                    End Sub)
         f.ts_Print.PerformClick()
 
         Dim sPdf As String = Nothing
@@ -94,6 +98,13 @@ Public Class PrintTests
         sPages = PrintedPages(38)
         Assert.That(sPages.Length, [Is].EqualTo(1))
         Assert.That(sPages(0), Does.Contain("Seite 1 von 1"))
+    End Sub
+
+    <Test>
+    Public Sub Print_TakesTheCopiesChosenInThePrintDialog()
+        Dim sPages() As String = PrintedPages(1, iCopies:=2)
+        Assert.That(sPages.Length, [Is].EqualTo(2))
+        Assert.That(sPages, [Is].All.Contain("Seite 1 von 1"))
     End Sub
 
 End Class

@@ -98,6 +98,13 @@ Public Class ProjectFileTests
         Assert.That(f.Text, [Is].EqualTo("PneumaCalc - gut.jalvera"))
     End Sub
 
+    ''' <summary>Ctrl+S, as the menu's shortcut key.</summary>
+    Private Shared Sub CtrlS(ByVal f As frm_jalvera_main)
+        Dim msg As Message = Message.Create(f.Handle, &H100, CType(Keys.S, IntPtr), IntPtr.Zero)
+        f.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(f, New Object() {msg, Keys.Control Or Keys.S})
+    End Sub
+
     <Test>
     Public Sub Save_WritesBackToTheOpenFileAndSaveAsToANewOne()
         Dim f = StartProgram()
@@ -106,10 +113,7 @@ Public Class ProjectFileTests
         f.ts_RecDel.PerformClick()
         Assert.That(f.ts_SaveFile.Enabled)
 
-        ' Ctrl+S, as the menu's shortcut key
-        Dim msg As Message = Message.Create(f.Handle, &H100, CType(Keys.S, IntPtr), IntPtr.Zero)
-        f.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(f, New Object() {msg, Keys.Control Or Keys.S})
+        CtrlS(f)
         Assert.That(bProjectChanged, [Is].False)
         Assert.That(File.ReadAllText(sFile), Does.Contain("jalvera_count:" & vbTab & "2"))
 
@@ -125,6 +129,20 @@ Public Class ProjectFileTests
         Assert.That(f.DataGridView_JALVERA.Rows(1).Cells("C1").Value, [Is].EqualTo("30"))
         Assert.That(f.DataGridView_JALVERA.Rows(1).Cells("C0").Value.ToString.Trim, [Is].EqualTo("2"), "records are renumbered")
         Assert.That(sPDescr(0), [Is].EqualTo("Beschreibung 1"))
+
+        ' a file that can't be written (a folder stands under its name) is told, and the project
+        ' stays unsaved
+        f.ts_RecDel.PerformClick()
+        File.Delete(sCopy)
+        Directory.CreateDirectory(sCopy)
+        Try
+            AnswerMessage()
+            CtrlS(f)
+        Finally
+            Directory.Delete(sCopy)
+        End Try
+        Assert.That(Messages, [Is].EqualTo({"PneumaCalc - I/O-Fehler: Die Datei  " & sCopy & "  konnte nicht geöffnet werden!"}))
+        Assert.That(bProjectChanged)
     End Sub
 
     <Test>

@@ -121,24 +121,54 @@ Public Class UpdateTests
         Return types
     End Function
 
+    ''' <summary>
+    ''' Checks the version by hand and takes the catalogue that the check offers; returns the text
+    ''' that the update dialog shows at its end, or Nothing. With bFails a message box is awaited.
+    ''' </summary>
+    Private Shared Function UpdateOnline(ByVal f As frm_jalvera_main, Optional ByVal bFails As Boolean = False) As String
+        Dim sInfo As String = Nothing
+        AnswerMessage()
+        OnNextModal(Sub(w)
+                        Dim d = CType(w, frm_basic_iupdate)
+                        If bFails Then AnswerMessage()
+                        d.btn_Update.PerformClick()
+                        WaitFor(Function() d.btn_OK.Enabled, 15000)
+                        If d.txt_Info.Visible Then sInfo = d.txt_Info.Text
+                        d.btn_OK.PerformClick()
+                    End Sub)
+        f.ms_Help_CheckVersion.PerformClick()
+        Return sInfo
+    End Function
+
     <Test>
     Public Sub OnlineUpdate_BringsTheNewTypesIntoTheCylinderDialog()
         ServerVersion("1.0", "2")
         Dim f = StartWithServer(iPort)
         Assert.That(DialogTypes(f).Any(Function(s) s.StartsWith("Beispiel - KZN")), [Is].False)
-        Dim sInfo As String = ""
-        AnswerMessage()
-        OnNextModal(Sub(w)
-                        Dim d = CType(w, frm_basic_iupdate)
-                        d.btn_Update.PerformClick()
-                        WaitFor(Function() d.btn_OK.Enabled, 15000)
-                        sInfo = d.txt_Info.Text
-                        d.btn_OK.PerformClick()
-                    End Sub)
-        f.ms_Help_CheckVersion.PerformClick()
+        Dim sInfo As String = UpdateOnline(f)
 
         Assert.That(sInfo, [Is].EqualTo("Die Zylinder-Datenbank hat jetzt die Version 2." & vbCrLf & vbCrLf & "7 Zylindertypen sind verfügbar."))
         Assert.That(DialogTypes(f).Any(Function(s) s.StartsWith("Beispiel - KZN")))
+    End Sub
+
+    <Test>
+    Public Sub OnlineUpdate_ThatFailsSaysSoAndKeepsTheCatalogue()
+        ServerVersion("1.0", "2")
+        Dim f = StartWithServer(iPort)
+        Dim sRdb As String = Path.Combine(sWww, "downloads", "cyl.rdb")
+        Dim sCatalogue As String = File.ReadAllText(Path.Combine(UserData, "cyl.rdb"))
+        Dim sInfo As String
+        File.Move(sRdb, sRdb & ".off")
+        Try
+            sInfo = UpdateOnline(f, True)
+        Finally
+            File.Move(sRdb & ".off", sRdb)
+        End Try
+
+        Assert.That(Messages(1), Does.Contain("PneumaCalc Error").And.Contain("404"))
+        Assert.That(sInfo, [Is].Null)
+        Assert.That(iCylType_Count, [Is].EqualTo(6))
+        Assert.That(File.ReadAllText(Path.Combine(UserData, "cyl.rdb")), [Is].EqualTo(sCatalogue))
     End Sub
 
     <Test>
