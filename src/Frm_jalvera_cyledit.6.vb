@@ -267,6 +267,8 @@ Partial Public Class frm_jalvera_cyledit
         ' in the picture box.
         Try
             CylGFX = New Bitmap(IO.Path.Combine(Application.StartupPath, "gfx", "wicyl_" & sTemp_JALVERA_TypNr & ".bmp"))
+            ' The picture shown so far is let go, with its file.
+            If PictureBox_Cyl.Image IsNot Nothing Then PictureBox_Cyl.Image.Dispose()
             PictureBox_Cyl.Image = CylGFX
             PictureBox_Cyl.Refresh()
         Catch ex As Exception

@@ -213,8 +213,8 @@ Partial Public Class frm_jalvera_cyledit
                 iCylType_Index = 1
                 Fill_Combo_Choice()
                 Fill_Combo_Kolben()
-                ' sCylBez_Tmp here still holds the value from the last SB_Manager call; SB_Manager
-                ' below rebuilds it from the refilled lists.
+                ' The designation is rebuilt from the refilled lists before the type box takes it.
+                Create_CylBez_Tmp()
                 TextBox_Input_ChoiceType.Text = sCylBez_Tmp
         End Select
 
@@ -237,8 +237,8 @@ Partial Public Class frm_jalvera_cyledit
         Timer1.Interval = 1000 'Timer Refresh All 1000ms
 
         ' Date and time are read and shown again on every tick.
-        Dim mDate As DateTime = Now.ToLongDateString()
-        Dim mTime As DateTime = Now.ToLongTimeString()
+        Dim mDate As String = Now.ToLongDateString()
+        Dim mTime As String = Now.ToLongTimeString()
         ToolStripStatusLabel_Date.Text = mDate
         ToolStripStatusLabel_Time.Text = mTime
     End Sub
@@ -286,14 +286,15 @@ Partial Public Class frm_jalvera_cyledit
             clr = CType(IIf(e.Index Mod 2 = 0, _
               Color.FromArgb(224, 224, 224), Color.WhiteSmoke), _
               System.Drawing.Color)
-            e.Graphics.FillRectangle(New SolidBrush(clr), _
-             e.Bounds)
+            Using br As New SolidBrush(clr)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
 
         ' Text starts at the top-left corner of the item bounds, with no padding or clipping.
-        e.Graphics.DrawString(txt, e.Font, _
-           New SolidBrush(e.ForeColor), _
-           e.Bounds.X, e.Bounds.Y)
+        Using br As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(txt, e.Font, br, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     '@@@ ComboBox_Input_Kolben @@@@@'
@@ -312,13 +313,14 @@ Partial Public Class frm_jalvera_cyledit
             clr = CType(IIf(e.Index Mod 2 = 0, _
               Color.FromArgb(224, 224, 224), Color.WhiteSmoke), _
               System.Drawing.Color)
-            e.Graphics.FillRectangle(New SolidBrush(clr), _
-             e.Bounds)
+            Using br As New SolidBrush(clr)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(txt, e.Font, _
-           New SolidBrush(e.ForeColor), _
-           e.Bounds.X, e.Bounds.Y)
+        Using br As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(txt, e.Font, br, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     '@@@ ComboBox_Unit_C @@@@@'
@@ -337,13 +339,14 @@ Partial Public Class frm_jalvera_cyledit
             clr = CType(IIf(e.Index Mod 2 = 0, _
               Color.FromArgb(224, 224, 224), Color.WhiteSmoke), _
               System.Drawing.Color)
-            e.Graphics.FillRectangle(New SolidBrush(clr), _
-             e.Bounds)
+            Using br As New SolidBrush(clr)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(txt, e.Font, _
-           New SolidBrush(e.ForeColor), _
-           e.Bounds.X, e.Bounds.Y)
+        Using br As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(txt, e.Font, br, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     '@@@ ComboBox_Unit_Q @@@@@'
@@ -362,13 +365,14 @@ Partial Public Class frm_jalvera_cyledit
             clr = CType(IIf(e.Index Mod 2 = 0, _
               Color.FromArgb(224, 224, 224), Color.WhiteSmoke), _
               System.Drawing.Color)
-            e.Graphics.FillRectangle(New SolidBrush(clr), _
-             e.Bounds)
+            Using br As New SolidBrush(clr)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(txt, e.Font, _
-           New SolidBrush(e.ForeColor), _
-           e.Bounds.X, e.Bounds.Y)
+        Using br As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(txt, e.Font, br, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
 #End Region

@@ -73,7 +73,7 @@ Partial Public Class frm_jalvera_cyledit
                 iCylKolben_Index = 1
                 ' Val only accepts "." as the decimal sign and stops at the first other character.
                 ' The comma is replaced so "12,5" reads as 12.5 and not 12.
-                dCylKolben_Index = CDec(Val(Replace(sCylTypeField(iCylType_Index, 1, 0), ",", ".")))
+                dCylKolben_Index = CDec(Val(Replace(sCylTypeField(iCylType_Index, 1, 1), ",", ".")))
                 bCylEdit_Initiated = True
                 Fill_Combo_Choice()
 

@@ -65,6 +65,8 @@ Public Class frm_jalvera_tool_derf
         '*** Eingabewerte On
         '***********************************************************************
         TextBox_Input1.Text = Replace(dTool_Derf_Betriebsdruck.ToString, ",", ".")
+        TextBox_Input2.Text = Replace(dTool_Derf_Belastung.ToString, ",", ".")
+        TextBox_Input3.Text = Replace(dTool_Derf_Fr.ToString, ",", ".")
         ' ToString follows the current culture and may emit a comma, so it is turned back into a
         ' dot for Val to read again.
         TextBox_Input4.Text = Replace(dTool_Derf_dKS.ToString, ",", ".")

@@ -59,7 +59,10 @@ Public Class frm_jalvera_tool_knickung
 
         ' ToString follows the current culture and may produce a comma. Replacing it keeps the
         ' text readable by Val in Berechnung.
+        TextBox_Input1.Text = Replace(dTool_Knickung_FK.ToString, ",", ".")
         TextBox_Input2.Text = Replace(dTool_Knickung_Hub.ToString, ",", ".")
+        TextBox_Input3.Text = Replace(dTool_Knickung_EModul.ToString, ",", ".")
+        TextBox_Input4.Text = Replace(dTool_Knickung_S.ToString, ",", ".")
         TextBox_Input1.Focus()
 
         ' 1 = round, 2 = square, any other value = hexagonal, matching the formulas in Berechnung.
