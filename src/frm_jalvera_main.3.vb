@@ -1,4 +1,4 @@
-﻿Partial Public Class frm_jalvera_main
+Partial Public Class frm_jalvera_main
     Inherits System.Windows.Forms.Form
 
 #Region "Form Menu"
