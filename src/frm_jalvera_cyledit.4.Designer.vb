@@ -1,4 +1,0 @@
-Partial Class frm_jalvera_cyledit
-    Inherits System.Windows.Forms.Form
-
-End Class
