@@ -1,17 +1,3 @@
-Imports System.IO  ' allows File Access
-Imports System.Text  ' allows Text Editing
-Imports System.Xml  ' allows XML
-Imports System.ComponentModel
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Imaging
-Imports System.Runtime.InteropServices
-Imports System.DirectoryServices
-
-Imports System.Drawing.Printing
-
-Imports System.Threading
-
-
 Partial Public Class frm_jalvera_main
 
     Inherits System.Windows.Forms.Form

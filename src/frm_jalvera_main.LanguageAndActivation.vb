@@ -1,7 +1,4 @@
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
-Imports System.IO.Path
-Imports System.Data.OleDb 'DataGridView
 
 Partial Public Class frm_jalvera_main
     Inherits System.Windows.Forms.Form
@@ -183,7 +180,7 @@ Partial Public Class frm_jalvera_main
     ''' enables the full feature set. The trial-day label set in Language_Set stays hidden after
     ''' this.
     ''' </summary>
-    Private Sub XHideActivate()
+    Private Sub HideActivation()
         'Hide Reg
         ts_Activate.Visible = False
         ts_OrderForm.Visible = False

@@ -159,7 +159,7 @@ MySkip:
     Private Sub ms_Help_Activate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ms_Help_Activate.Click
         frm_jalvera_register.ShowDialog()
         ' The activation entries are hidden only after a successful registration.
-        If bRegSuccess = True Then XHideActivate()
+        If bRegSuccess = True Then HideActivation()
     End Sub
 
     Private Sub ms_Help_Intro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ms_Help_Intro.Click
@@ -274,7 +274,7 @@ MySkip:
 
     Private Sub ts_Activate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_Activate.Click
         frm_jalvera_register.ShowDialog()
-        If bRegSuccess = True Then XHideActivate()
+        If bRegSuccess = True Then HideActivation()
     End Sub
 
 #End Region

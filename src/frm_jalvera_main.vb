@@ -1,6 +1,3 @@
-Imports System.IO              'must bee imported to get access to StreamReader / StreamWriter
-Imports VB = Microsoft.VisualBasic
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm_jalvera_main
     Inherits System.Windows.Forms.Form
@@ -93,7 +90,7 @@ Partial Public Class frm_jalvera_main
         Trial_Check()
         License_Load()
         If bShareware = False Then
-            If bLic_STE_Expired Then BASIC_Deactivating() Else XHideActivate()
+            If bLic_STE_Expired Then BASIC_Deactivating() Else HideActivation()
         ElseIf iDateDiff >= 1 Then
             BASIC_Activating()
         Else
