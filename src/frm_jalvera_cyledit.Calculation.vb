@@ -29,7 +29,7 @@ Partial Public Class frm_jalvera_cyledit
     Dim dDurchmesserKolbenMin As Decimal
     Dim dDurchmesserKolbenMax As Decimal
 
-    Dim j, th As Decimal
+    Dim dEckmass, dGrenzwert As Decimal
 
     'Input
     dAnzahlAktuator = Val(TextBox_Input_Stck.Text)
@@ -47,8 +47,8 @@ Partial Public Class frm_jalvera_cyledit
     dKolbenstange = dKolbenstangeRechts
     dVol_1grad_1bar = dKolbenstangeRechts
     dHypothenuse_1 = 0
-    j = 0
-    th = 0
+    dEckmass = 0
+    dGrenzwert = 0
 
     dHub = Val(TextBox_Input_Hub.Text)
     ' The stroke field doubles as the swing angle, so the stroke checks also guard dSchwenkwinkel.
@@ -196,9 +196,9 @@ Partial Public Class frm_jalvera_cyledit
 
             Case "3"
               'Kolbenstange Rechts muss wegen Winkelübertragung mit 2 Umlenkungen bis 30° kleiner als Kolben*cos(30°) sein
-              j = dKolbenstangeRechts / Math.Cos(Math.PI / 6)
-              th = dDurchmesser3 * Math.Cos(Math.PI / 6)
-              If j > dDurchmesser3 Then
+              dEckmass = dKolbenstangeRechts / Math.Cos(Math.PI / 6)
+              dGrenzwert = dDurchmesser3 * Math.Cos(Math.PI / 6)
+              If dEckmass > dDurchmesser3 Then
                 iCylEdit_InputError = 17
                 GoTo ExitCalc
               End If
@@ -251,9 +251,9 @@ Partial Public Class frm_jalvera_cyledit
 
               Case "3"
                 'Kolbenstange Links muss wegen Winkelübertragung mit 2 Umlenkungen bis 30° kleiner als Kolben*cos(30°) sein
-                j = dKolbenstangeLinks / Math.Cos(Math.PI / 6)
-                th = dDurchmesser3 * Math.Cos(Math.PI / 6)
-                If j > dDurchmesser3 Then
+                dEckmass = dKolbenstangeLinks / Math.Cos(Math.PI / 6)
+                dGrenzwert = dDurchmesser3 * Math.Cos(Math.PI / 6)
+                If dEckmass > dDurchmesser3 Then
                   iCylEdit_InputError = 18
                   GoTo ExitCalc
                 End If
@@ -309,20 +309,20 @@ Partial Public Class frm_jalvera_cyledit
                 dDurchmesserKolbenMax = dDurchmesser2
               End If
 
-              ' th is set before each GoTo, because the message for error 19 prints it. The first
-              ' test uses the smaller piston side; the cos30° test below uses the larger side.
+              ' dGrenzwert is set before each GoTo, because the message for error 19 prints it. The
+              ' first test uses the smaller piston side; the cos30° test below uses the larger side.
               If dKolbenstangeRechts > dDurchmesserKolbenMin Then
-                th = dDurchmesserKolbenMin
+                dGrenzwert = dDurchmesserKolbenMin
                 iCylEdit_InputError = 19
                 GoTo ExitCalc
               End If
 
               'Kolbenstange Rechts muss wegen Winkelübertragung mit 2 Umlenkungen bis 30° kleiner als Kolben*cos(30°) sein
-              j = dKolbenstangeRechts / Math.Cos(Math.PI / 6)
+              dEckmass = dKolbenstangeRechts / Math.Cos(Math.PI / 6)
               ' For example, a larger side of 40 allows a rod of up to 40·cos30° = 34.64 on this
               ' test.
-              If j > dDurchmesserKolbenMax Then
-                th = dDurchmesserKolbenMax * Math.Cos(Math.PI / 6)
+              If dEckmass > dDurchmesserKolbenMax Then
+                dGrenzwert = dDurchmesserKolbenMax * Math.Cos(Math.PI / 6)
                 iCylEdit_InputError = 19
                 GoTo ExitCalc
               End If
@@ -370,15 +370,15 @@ Partial Public Class frm_jalvera_cyledit
 
                 ' This mirrors the right-side type "3" check, with error 20.
                 If dKolbenstangeLinks > dDurchmesserKolbenMin Then
-                  th = dDurchmesserKolbenMin
+                  dGrenzwert = dDurchmesserKolbenMin
                   iCylEdit_InputError = 20
                   GoTo ExitCalc
                 End If
 
                 'Kolbenstange Links muss wegen Winkelübertragung mit 2 Umlenkungen bis 30° kleiner als Kolben*cos(30°) sein
-                j = dKolbenstangeLinks / Math.Cos(Math.PI / 6)
-                If j > dDurchmesserKolbenMax Then
-                  th = dDurchmesserKolbenMax * Math.Cos(Math.PI / 6)
+                dEckmass = dKolbenstangeLinks / Math.Cos(Math.PI / 6)
+                If dEckmass > dDurchmesserKolbenMax Then
+                  dGrenzwert = dDurchmesserKolbenMax * Math.Cos(Math.PI / 6)
                   iCylEdit_InputError = 20
                   GoTo ExitCalc
                 End If
@@ -697,8 +697,8 @@ Partial Public Class frm_jalvera_cyledit
     Exit Sub
 
 ExitCalc:
-    ' Each code focuses and selects the field that caused it. Codes 17 to 20 append th, rounded to
-    ' four places, in mm.
+    ' Each code focuses and selects the field that caused it. Codes 17 to 20 append dGrenzwert,
+    ' rounded to four places, in mm.
     Select Case iCylEdit_InputError
       Case 1
         TextBox_Input_Stck.Focus()
@@ -788,22 +788,22 @@ ExitCalc:
       Case 17
         TextBox_Input_KS1_Rechts.Focus()
         TextBox_Input_KS1_Rechts.SelectAll()
-        MsgBox(sLX_MSG(79, 2) & vbNewLine & sLX_MSG(79, 3) & Math.Round(th, 4).ToString & "mm", MsgBoxStyle.Critical, sLX_MSG(79, 1))
+        MsgBox(sLX_MSG(79, 2) & vbNewLine & sLX_MSG(79, 3) & Math.Round(dGrenzwert, 4).ToString & "mm", MsgBoxStyle.Critical, sLX_MSG(79, 1))
 
       Case 18
         TextBox_Input_KS1_Links.Focus()
         TextBox_Input_KS1_Links.SelectAll()
-        MsgBox(sLX_MSG(79, 2) & vbNewLine & sLX_MSG(79, 3) & Math.Round(th, 4).ToString & "mm", MsgBoxStyle.Critical, sLX_MSG(79, 1))
+        MsgBox(sLX_MSG(79, 2) & vbNewLine & sLX_MSG(79, 3) & Math.Round(dGrenzwert, 4).ToString & "mm", MsgBoxStyle.Critical, sLX_MSG(79, 1))
 
       Case 19
         TextBox_Input_KS1_Rechts.Focus()
         TextBox_Input_KS1_Rechts.SelectAll()
-        MsgBox(sLX_MSG(80, 2) & vbNewLine & sLX_MSG(80, 3) & Math.Round(th, 4).ToString & "mm", MsgBoxStyle.Critical, sLX_MSG(80, 1))
+        MsgBox(sLX_MSG(80, 2) & vbNewLine & sLX_MSG(80, 3) & Math.Round(dGrenzwert, 4).ToString & "mm", MsgBoxStyle.Critical, sLX_MSG(80, 1))
 
       Case 20
         TextBox_Input_KS1_Links.Focus()
         TextBox_Input_KS1_Links.SelectAll()
-        MsgBox(sLX_MSG(80, 2) & vbNewLine & sLX_MSG(80, 3) & Math.Round(th, 4).ToString & "mm", MsgBoxStyle.Critical, sLX_MSG(80, 1))
+        MsgBox(sLX_MSG(80, 2) & vbNewLine & sLX_MSG(80, 3) & Math.Round(dGrenzwert, 4).ToString & "mm", MsgBoxStyle.Critical, sLX_MSG(80, 1))
 
       Case 21
         TextBox_Input_KS1_Rechts.Focus()

@@ -24,39 +24,38 @@ Partial Public Class frm_jalvera_cyledit
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub Fill_DG_Results()
-        Dim tmp_DGV As DataGridView = DataGridView_Results
         Dim i As Integer
 
         ' Reset DataGridView
-        tmp_DGV.RowCount = 1
+        DataGridView_Results.RowCount = 1
         ' Dropping every column also drops every row, so each call rebuilds exactly C1 to C3 plus
         ' the result rows. Without it, a second call would append another set of columns. RowCount
         ' is set first, while columns still exist. Setting it after this line would make the grid
         ' add a column of its own before C1.
-        tmp_DGV.ColumnCount = 0
-        tmp_DGV.Refresh()
+        DataGridView_Results.ColumnCount = 0
+        DataGridView_Results.Refresh()
 
         ' Erste Spalte behinhaltet den Wert
-        tmp_DGV.Columns.Add("C1", sLX_Cyl_DGV_Columns(1))
-        tmp_DGV.Columns("C1").Width = 255
-        tmp_DGV.Columns("C1").MinimumWidth = 50
-        tmp_DGV.Columns("C1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+        DataGridView_Results.Columns.Add("C1", sLX_Cyl_DGV_Columns(1))
+        DataGridView_Results.Columns("C1").Width = 255
+        DataGridView_Results.Columns("C1").MinimumWidth = 50
+        DataGridView_Results.Columns("C1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
         ' Zweite Spalte behinhaltet den Einheitenwert
-        tmp_DGV.Columns.Add("C2", sLX_Cyl_DGV_Columns(2))
-        tmp_DGV.Columns("C2").Width = 100
-        tmp_DGV.Columns("C2").MinimumWidth = 50
-        tmp_DGV.Columns("C2").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+        DataGridView_Results.Columns.Add("C2", sLX_Cyl_DGV_Columns(2))
+        DataGridView_Results.Columns("C2").Width = 100
+        DataGridView_Results.Columns("C2").MinimumWidth = 50
+        DataGridView_Results.Columns("C2").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         ' Dritte Spalte behinhaltet den Einheitentext
-        tmp_DGV.Columns.Add("C3", sLX_Cyl_DGV_Columns(3))
-        tmp_DGV.Columns("C3").Width = 68
-        tmp_DGV.Columns("C3").MinimumWidth = 50
-        tmp_DGV.Columns("C3").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridView_Results.Columns.Add("C3", sLX_Cyl_DGV_Columns(3))
+        DataGridView_Results.Columns("C3").Width = 68
+        DataGridView_Results.Columns("C3").MinimumWidth = 50
+        DataGridView_Results.Columns("C3").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
 
         ' Alle Node durchlaufen
         For i = 1 To iCylEdit_ResultCount
             ' Node einfügen
-            tmp_DGV.Rows.Add(sCylEdit_ResultField(i, 0), sCylEdit_ResultField(i, 1), sCylEdit_ResultField(i, 2))
+            DataGridView_Results.Rows.Add(sCylEdit_ResultField(i, 0), sCylEdit_ResultField(i, 1), sCylEdit_ResultField(i, 2))
         Next
 
     End Sub
@@ -109,10 +108,10 @@ Partial Public Class frm_jalvera_cyledit
                 ' point is refused while selected text still holds one.
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -120,10 +119,10 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
+                    Dim sText As String = .Text
                     ' This blocks a second zero only while the text is exactly "0". "05" can still
                     ' be typed and is reduced to "5" when the box is left.
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -169,10 +168,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -180,8 +179,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -227,10 +226,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -238,8 +237,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -285,10 +284,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -296,8 +295,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -343,10 +342,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -354,8 +353,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -397,10 +396,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -408,8 +407,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -455,10 +454,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -466,8 +465,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -509,10 +508,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -520,8 +519,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -567,10 +566,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -578,8 +577,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -625,10 +624,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -636,8 +635,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9
@@ -683,10 +682,10 @@ Partial Public Class frm_jalvera_cyledit
             Select Case Asc(e.KeyChar)
                 Case 44, 46 ' Komma und Punkt
                     ' Punktzahl im Text überprüfen
-                    Dim i_point As String = .Text
-                    If i_point.IndexOf(".") > -1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf(".") > -1 Then
                         e.Handled = True
-                    ElseIf i_point.Length = 0 Then
+                    ElseIf sText.Length = 0 Then
                         .AppendText("0.")
                         e.Handled = True
                     Else
@@ -694,8 +693,8 @@ Partial Public Class frm_jalvera_cyledit
                         e.Handled = True
                     End If
                 Case 48 ' 0
-                    Dim i_null As String = .Text
-                    If i_null.IndexOf("0") = 0 And i_null.Length = 1 Then
+                    Dim sText As String = .Text
+                    If sText.IndexOf("0") = 0 And sText.Length = 1 Then
                         e.Handled = True
                     End If
                 Case 49 To 57 ' 1 bis 9

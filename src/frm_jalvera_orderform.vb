@@ -548,16 +548,16 @@ LBL_EXIT:
     ''' Nur Ziffern und Backspace sind zulässig.
     ''' </summary>
     Private Sub txt_Anz_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Anz.KeyPress
-        Const NoASCII As Integer = 48       ' "0"
-        Const NoZIF As Integer = 49       ' "1"
+        Const AscZero As Integer = 48       ' "0"
+        Const AscOne As Integer = 49       ' "1"
 
-        Const NumBSP As Integer = 8         ' Backspace
+        Const AscBackspace As Integer = 8         ' Backspace
 
         Dim sTmp As String
 
         With txt_Anz
             Select Case Asc(e.KeyChar)
-                Case NoASCII
+                Case AscZero
                     sTmp = .Text
 
                     ' A zero is refused only while the field holds exactly "0", so "00" cannot be
@@ -568,9 +568,9 @@ LBL_EXIT:
 
                 ' Only the digits "1" to "9" pass here. The digit "0" and Backspace are handled by
                 ' their own cases, and every other key is swallowed.
-                Case NoZIF To 57   ' Ziffern Abfangen "1" ... "9"
+                Case AscOne To 57   ' Ziffern Abfangen "1" ... "9"
                     ' OK
-                Case NumBSP     ' Backspace erlauben
+                Case AscBackspace     ' Backspace erlauben
                     ' OK
                 Case Else
                     e.Handled = True    ' keine weiteren Tastatureingaben
@@ -591,25 +591,25 @@ LBL_EXIT:
     End Sub
 
     Private Sub txt_UAnz_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_UAnz.KeyPress
-        Const NoASCII As Integer = 48       ' "0"
-        Const NoZIF As Integer = 49       ' "1"
+        Const AscZero As Integer = 48       ' "0"
+        Const AscOne As Integer = 49       ' "1"
 
-        Const NumBSP As Integer = 8         ' Backspace
+        Const AscBackspace As Integer = 8         ' Backspace
 
         Dim sTmp As String
 
         With txt_UAnz
             Select Case Asc(e.KeyChar)
-                Case NoASCII
+                Case AscZero
                     sTmp = .Text
 
                     If sTmp.IndexOf("0") = 0 And sTmp.Length = 1 Then
                         e.Handled = True
                     End If
 
-                Case NoZIF To 57   ' Ziffern Abfangen "1" ... "9"
+                Case AscOne To 57   ' Ziffern Abfangen "1" ... "9"
                     ' OK
-                Case NumBSP     ' Backspace erlauben
+                Case AscBackspace     ' Backspace erlauben
                     ' OK
                 Case Else
                     e.Handled = True    ' keine weiteren Tastatureingaben

@@ -256,47 +256,47 @@ Public Class frm_jalvera_tool_knickung
 #Region "TextBox Input Validation"
 
     Private Sub TextBox_Input1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Input1.KeyPress
-        Dim sTextBox As TextBox
-        sTextBox = TextBox_Input1
+        Dim tb As TextBox
+        tb = TextBox_Input1
 
         ' Only digits, backspace and one decimal separator get through. A typed comma is stored as
         ' '.', so the text always stays in Val's format, and no minus sign can be entered.
         Select Case Asc(e.KeyChar)
             Case 44, 46 ' "," or "."
-                Dim local As String
-                local = sTextBox.Text
+                Dim sText As String
+                sText = tb.Text
                 ' A second separator is discarded.
-                If local.IndexOf(".") > -1 Then
+                If sText.IndexOf(".") > -1 Then
                     e.Handled = True
                     Exit Sub
                 Else
                     ' A separator typed into an empty box becomes "0." so the text never starts
                     ' with '.'.
-                    If local.Length = 0 Then
-                        sTextBox.AppendText( _
+                    If sText.Length = 0 Then
+                        tb.AppendText( _
                         "0" & ".")
                         e.Handled = True
                     Else
-                        sTextBox.AppendText(".")
+                        tb.AppendText(".")
                         e.Handled = True
                     End If
                 End If
             Case 48 ' "0"
-                Dim local As String
-                local = sTextBox.Text
+                Dim sText As String
+                sText = tb.Text
                 ' Blocks a second leading zero, e.g. "00". A zero after "0." is still allowed.
-                If (local.IndexOf("0") = 0 And local.Length = 1) Then
+                If (sText.IndexOf("0") = 0 And sText.Length = 1) Then
                     e.Handled = True
                     Exit Sub
                 End If
             Case 49 To 57 ' "1" to "9"
 
-            Case 08
+            Case Keys.Back
                 ' do nothing
             Case Else
                 e.Handled = True
         End Select
-        sTextBox = Nothing
+        tb = Nothing
     End Sub
 
     Private Sub TextBox_Input1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Input1.Leave
@@ -323,41 +323,41 @@ Public Class frm_jalvera_tool_knickung
     ''' Same rules as TextBox_Input1_KeyPress.
     ''' </summary>
     Private Sub TextBox_Input2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Input2.KeyPress
-        Dim sTextBox As TextBox
-        sTextBox = TextBox_Input2
+        Dim tb As TextBox
+        tb = TextBox_Input2
 
         Select Case Asc(e.KeyChar)
             Case 44, 46 ' "," or "."
-                Dim local As String
-                local = sTextBox.Text
-                If local.IndexOf(".") > -1 Then
+                Dim sText As String
+                sText = tb.Text
+                If sText.IndexOf(".") > -1 Then
                     e.Handled = True
                     Exit Sub
                 Else
-                    If local.Length = 0 Then
-                        sTextBox.AppendText( _
+                    If sText.Length = 0 Then
+                        tb.AppendText( _
                         "0" & ".")
                         e.Handled = True
                     Else
-                        sTextBox.AppendText(".")
+                        tb.AppendText(".")
                         e.Handled = True
                     End If
                 End If
             Case 48 ' "0"
-                Dim local As String
-                local = sTextBox.Text
-                If (local.IndexOf("0") = 0 And local.Length = 1) Then
+                Dim sText As String
+                sText = tb.Text
+                If (sText.IndexOf("0") = 0 And sText.Length = 1) Then
                     e.Handled = True
                     Exit Sub
                 End If
             Case 49 To 57 ' "1" to "9"
 
-            Case 08
+            Case Keys.Back
                 ' do nothing
             Case Else
                 e.Handled = True
         End Select
-        sTextBox = Nothing
+        tb = Nothing
     End Sub
 
     ''' <summary>
@@ -380,41 +380,41 @@ Public Class frm_jalvera_tool_knickung
     End Sub
 
     Private Sub TextBox_Input3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Input3.KeyPress
-        Dim sTextBox As TextBox
-        sTextBox = TextBox_Input3
+        Dim tb As TextBox
+        tb = TextBox_Input3
 
         Select Case Asc(e.KeyChar)
             Case 44, 46 ' "," or "."
-                Dim local As String
-                local = sTextBox.Text
-                If local.IndexOf(".") > -1 Then
+                Dim sText As String
+                sText = tb.Text
+                If sText.IndexOf(".") > -1 Then
                     e.Handled = True
                     Exit Sub
                 Else
-                    If local.Length = 0 Then
-                        sTextBox.AppendText( _
+                    If sText.Length = 0 Then
+                        tb.AppendText( _
                         "0" & ".")
                         e.Handled = True
                     Else
-                        sTextBox.AppendText(".")
+                        tb.AppendText(".")
                         e.Handled = True
                     End If
                 End If
             Case 48 ' "0"
-                Dim local As String
-                local = sTextBox.Text
-                If (local.IndexOf("0") = 0 And local.Length = 1) Then
+                Dim sText As String
+                sText = tb.Text
+                If (sText.IndexOf("0") = 0 And sText.Length = 1) Then
                     e.Handled = True
                     Exit Sub
                 End If
             Case 49 To 57 ' "1" to "9"
 
-            Case 08
+            Case Keys.Back
                 ' do nothing
             Case Else
                 e.Handled = True
         End Select
-        sTextBox = Nothing
+        tb = Nothing
     End Sub
 
     Private Sub TextBox_Input3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Input3.Leave
@@ -434,41 +434,41 @@ Public Class frm_jalvera_tool_knickung
     End Sub
 
     Private Sub TextBox_Input4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Input4.KeyPress
-        Dim sTextBox As TextBox
-        sTextBox = TextBox_Input4
+        Dim tb As TextBox
+        tb = TextBox_Input4
 
         Select Case Asc(e.KeyChar)
             Case 44, 46 ' "," or "."
-                Dim local As String
-                local = sTextBox.Text
-                If local.IndexOf(".") > -1 Then
+                Dim sText As String
+                sText = tb.Text
+                If sText.IndexOf(".") > -1 Then
                     e.Handled = True
                     Exit Sub
                 Else
-                    If local.Length = 0 Then
-                        sTextBox.AppendText( _
+                    If sText.Length = 0 Then
+                        tb.AppendText( _
                         "0" & ".")
                         e.Handled = True
                     Else
-                        sTextBox.AppendText(".")
+                        tb.AppendText(".")
                         e.Handled = True
                     End If
                 End If
             Case 48 ' "0"
-                Dim local As String
-                local = sTextBox.Text
-                If (local.IndexOf("0") = 0 And local.Length = 1) Then
+                Dim sText As String
+                sText = tb.Text
+                If (sText.IndexOf("0") = 0 And sText.Length = 1) Then
                     e.Handled = True
                     Exit Sub
                 End If
             Case 49 To 57 ' "1" to "9"
 
-            Case 08
+            Case Keys.Back
                 ' do nothing
             Case Else
                 e.Handled = True
         End Select
-        sTextBox = Nothing
+        tb = Nothing
     End Sub
 
     Private Sub TextBox_Input4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Input4.Leave
