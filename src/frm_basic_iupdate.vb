@@ -20,16 +20,13 @@ Public Class frm_basic_iupdate
         ProgressBar1.Maximum = 100
     End Sub
 
-    Private Sub DB_iLoad(sFNameURL As String, sFNameSAVE As String)
+    Private Sub DB_Download(sFNameURL As String, sFNameSAVE As String)
 
         httpClient = New Net.WebClient()
-        Dim sFNameUrl_ As String = sFNameURL
-        Dim sFNameSave_ As String = sFNameSAVE
-
 
         Try
             ProgressBar1.Visible = True
-            httpClient.DownloadFileAsync(New Uri(sFNameUrl_), sFNameSave_)
+            httpClient.DownloadFileAsync(New Uri(sFNameURL), sFNameSAVE)
         Catch ex As Exception
             MsgBox("PneumaCalc Error" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, Nothing)
         End Try
@@ -50,9 +47,7 @@ Public Class frm_basic_iupdate
         IO.File.Delete(sAppDataFolder & "\PneumaCalc\cyl.rdb.part")
         mdl_basic_ini.Cyl_Load(sAppDataFolder & "\PneumaCalc\cyl.rdb")
 
-        Dim sTemp As String = sLX_DB_Update(4) & iDB_FileVersion & sLX_DB_Update(5) & vbNewLine & vbNewLine & iCylType_Count & sLX_DB_Update(6)
-
-        txt_Info.Text = sTemp
+        txt_Info.Text = sLX_DB_Update(4) & iDB_FileVersion & sLX_DB_Update(5) & vbNewLine & vbNewLine & iCylType_Count & sLX_DB_Update(6)
         txt_Info.Visible = True
         btn_OK.Enabled = True
     End Sub
@@ -81,7 +76,7 @@ Public Class frm_basic_iupdate
         btn_OK.Visible = True
         btn_OK.Enabled = False
 
-        Call DB_iLoad(sUpdateServer & "downloads/cyl.rdb", sAppDataFolder & "\PneumaCalc\cyl.rdb.part")
+        Call DB_Download(sUpdateServer & "downloads/cyl.rdb", sAppDataFolder & "\PneumaCalc\cyl.rdb.part")
     End Sub
 
     Private Sub btn_Cancel_Click(sender As System.Object, e As System.EventArgs) Handles btn_Cancel.Click

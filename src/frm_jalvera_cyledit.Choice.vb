@@ -203,7 +203,7 @@ Partial Public Class frm_jalvera_cyledit
                 ' Val reads only the leading number and expects a dot, hence the comma
                 ' replacement; "12,5/16" compares as 12.5. The last matching row wins, and no
                 ' match selects the first row.
-                If Val(Replace(sCylTypeField(iCylType_Index, i, 1), ",", ".")) = CDbl(dCylKolben_Index) Then
+                If Val(Replace(sCylTypeField(iCylType_Index, i, 1), ",", ".")) = dCylKolben_Index Then
                     j = i - 1
                 End If
             Next

@@ -237,10 +237,8 @@ Partial Public Class frm_jalvera_cyledit
         Timer1.Interval = 1000 'Timer Refresh All 1000ms
 
         ' Date and time are read and shown again on every tick.
-        Dim mDate As String = Now.ToLongDateString()
-        Dim mTime As String = Now.ToLongTimeString()
-        ToolStripStatusLabel_Date.Text = mDate
-        ToolStripStatusLabel_Time.Text = mTime
+        ToolStripStatusLabel_Date.Text = Now.ToLongDateString()
+        ToolStripStatusLabel_Time.Text = Now.ToLongTimeString()
     End Sub
 
     ''' <summary>
@@ -275,7 +273,6 @@ Partial Public Class frm_jalvera_cyledit
         ' Items must convert with CStr; other item types throw here.
         Dim txt As String = CStr(cmb.Items(e.Index))
         Dim clr As Color
-        Dim clrd As Color = Nothing
 
         ' Selected or hot-tracked items use the system highlight; all others get striped.
         If ((e.State And DrawItemState.HotLight) Or _
@@ -304,7 +301,6 @@ Partial Public Class frm_jalvera_cyledit
         Dim cmb As ComboBox = ComboBox_Input_Kolben
         Dim txt As String = CStr(cmb.Items(e.Index))
         Dim clr As Color
-        Dim clrd As Color = Nothing
 
         If ((e.State And DrawItemState.HotLight) Or _
          (e.State And DrawItemState.Selected)) <> 0 Then
@@ -330,7 +326,6 @@ Partial Public Class frm_jalvera_cyledit
         Dim cmb As ComboBox = ComboBox_Unit_C
         Dim txt As String = CStr(cmb.Items(e.Index))
         Dim clr As Color
-        Dim clrd As Color = Nothing
 
         If ((e.State And DrawItemState.HotLight) Or _
          (e.State And DrawItemState.Selected)) <> 0 Then
@@ -356,7 +351,6 @@ Partial Public Class frm_jalvera_cyledit
         Dim cmb As ComboBox = ComboBox_Unit_Q
         Dim txt As String = CStr(cmb.Items(e.Index))
         Dim clr As Color
-        Dim clrd As Color = Nothing
 
         If ((e.State And DrawItemState.HotLight) Or _
          (e.State And DrawItemState.Selected)) <> 0 Then

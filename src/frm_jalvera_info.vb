@@ -35,15 +35,11 @@ Public Class frm_jalvera_info
     End Sub
 
     Private Sub llbl_email_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbl_Email.LinkClicked
-        Dim s As String
-        s = "mailto:info@vendor.example"
-        Call BASIC_Open(s)
+        Call BASIC_Open("mailto:info@vendor.example")
     End Sub
 
     Private Sub llbl_Web_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbl_Web.LinkClicked
-        Dim s As String
-        s = "http://www.vendor.example"
-        Call BASIC_Open(s)
+        Call BASIC_Open("http://www.vendor.example")
     End Sub
 
 

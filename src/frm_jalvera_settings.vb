@@ -79,8 +79,6 @@ Public Class frm_jalvera_settings
 
     ' KeyPress-Event für Combo Sprache deaktivieren
     Private Sub ComboBox_Language_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_Language.KeyPress
-        Dim key As Integer = Asc(e.KeyChar)
-
         ' Swallowing every typed key keeps free text out of the combo, so SelectedItem stays one
         ' of the two entries.
         e.Handled = True

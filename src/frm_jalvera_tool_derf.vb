@@ -292,7 +292,7 @@ Public Class frm_jalvera_tool_derf
                     Exit Sub
                 End If
             Case 49 To 57   ' 1..9
-            Case 8  ' Backspace
+            Case Keys.Back
             ' Minus signs and all other keys are dropped, so only non-negative numbers can be
             ' typed.
             Case Else
@@ -356,7 +356,7 @@ Public Class frm_jalvera_tool_derf
                     Exit Sub
                 End If
             Case 49 To 57   ' 1..9
-            Case 8  ' Backspace
+            Case Keys.Back
             Case Else
                 e.Handled = True
         End Select
@@ -415,7 +415,7 @@ Public Class frm_jalvera_tool_derf
                     Exit Sub
                 End If
             Case 49 To 57   ' 1..9
-            Case 8  ' Backspace
+            Case Keys.Back
             Case Else
                 e.Handled = True
         End Select
@@ -470,7 +470,7 @@ Public Class frm_jalvera_tool_derf
                     Exit Sub
                 End If
             Case 49 To 57   ' 1..9
-            Case 8  ' Backspace
+            Case Keys.Back
             Case Else
                 e.Handled = True
         End Select

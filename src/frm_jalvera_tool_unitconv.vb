@@ -15,8 +15,7 @@ Public Class frm_jalvera_tool_unitconv
         If iUnit_P_IndexR = 0 Then iUnit_P_IndexR = 2
 
         'Fill Arrows
-        Dim pic1 As New Bitmap(IO.Path.Combine(Application.StartupPath, "gfx", "arrow_greyblue.png"))
-        Panel_Arrow.BackgroundImage = DirectCast(pic1, System.Drawing.Image)
+        Panel_Arrow.BackgroundImage = New Bitmap(IO.Path.Combine(Application.StartupPath, "gfx", "arrow_greyblue.png"))
         Panel_Arrow.Refresh()
 
         Select Case iToolStart
@@ -69,7 +68,7 @@ Public Class frm_jalvera_tool_unitconv
         dTool_UnitConv_PI = Val(TextBox_Input.Text)
 
         'Umrechnung PR = Umrechnungsfaktor Input x Input Wert   
-        dTool_UnitConv_PR = CDbl(dTool_UnitConv_PI) * Val(sUnit_P(iUnit_P_IndexI, 2)) / Val(sUnit_P(iUnit_P_IndexR, 2))
+        dTool_UnitConv_PR = dTool_UnitConv_PI * Val(sUnit_P(iUnit_P_IndexI, 2)) / Val(sUnit_P(iUnit_P_IndexR, 2))
 
         ' Only the display is rounded to 6 places; dTool_UnitConv_PR keeps the full value.
         RLabel_Result.Text = Math.Round(dTool_UnitConv_PR, 6).ToString
@@ -191,7 +190,7 @@ Public Class frm_jalvera_tool_unitconv
 
                 Case 49 To 57
 
-                Case 8
+                Case Keys.Back
                     'OK
 
                 Case Else
