@@ -206,9 +206,9 @@ Partial Public Class frm_jalvera_cyledit
     ''' </summary>
     Private Sub CylMode_Switch()
         Select Case iCylShowMode
-            Case Is = 0 'DB
+            Case Is = 0 'User
                 'Nothing to do only TextboxENABLED: False=> frm_jalvera_cyledit.TextBox_Input_ChoiceHerst
-            Case Else 'User
+            Case Else 'DB
                 ' The reset comes before both fills, which run with this index.
                 iCylType_Index = 1
                 Fill_Combo_Choice()

@@ -62,7 +62,7 @@ Partial Public Class frm_jalvera_cyledit
 
 #End Region
 
-#Region "TextBox Input Stckm"
+#Region "TextBox Input Stck"
 
     Private Sub TextBox_Input_Stck_KeyPress(sender As Object, ByVal e As KeyPressEventArgs) Handles TextBox_Input_Stck.KeyPress
 
