@@ -551,8 +551,6 @@ LBL_EXIT:
         Const AscZero As Integer = 48       ' "0"
         Const AscOne As Integer = 49       ' "1"
 
-        Const AscBackspace As Integer = 8         ' Backspace
-
         Dim sTmp As String
 
         With txt_Anz
@@ -570,7 +568,7 @@ LBL_EXIT:
                 ' their own cases, and every other key is swallowed.
                 Case AscOne To 57   ' Ziffern Abfangen "1" ... "9"
                     ' OK
-                Case AscBackspace     ' Backspace erlauben
+                Case Keys.Back     ' Backspace erlauben
                     ' OK
                 Case Else
                     e.Handled = True    ' keine weiteren Tastatureingaben
@@ -594,8 +592,6 @@ LBL_EXIT:
         Const AscZero As Integer = 48       ' "0"
         Const AscOne As Integer = 49       ' "1"
 
-        Const AscBackspace As Integer = 8         ' Backspace
-
         Dim sTmp As String
 
         With txt_UAnz
@@ -609,7 +605,7 @@ LBL_EXIT:
 
                 Case AscOne To 57   ' Ziffern Abfangen "1" ... "9"
                     ' OK
-                Case AscBackspace     ' Backspace erlauben
+                Case Keys.Back     ' Backspace erlauben
                     ' OK
                 Case Else
                     e.Handled = True    ' keine weiteren Tastatureingaben
